@@ -1,0 +1,133 @@
+Imports System.Threading
+Imports System.Media
+Imports AxShockwaveFlashObjects
+Imports System.Drawing.Drawing2D
+Imports Microsoft.VisualBasic.PowerPacks
+
+
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'değişken kısmı
+    'oyuncu
+    Public oyuncu(4) As el
+    ''' <summary>
+    ''' VB array bounds are inclusive, so (53) gives 54 slots, indexed 0 to 53. Every array here
+    ''' follows this rule; for example, oyuncu(4) has five slots, 0 to 4.
+    ''' </summary>
+    Public kagit(53) As kart
+    'denenecek oyuncuresimleri
+    Public oyuncuresimleri(4) As String
+    'kartların kapalı halleri için
+    Public kagitlar(53) As System.Windows.Forms.PictureBox
+    ''' <summary>
+    ''' This array has the same bound as kagitlar and kagit, so an index that is valid in one of
+    ''' them is valid in all three.
+    ''' </summary>
+    Public kagitlaryan(53) As System.Windows.Forms.PictureBox
+    ''' <summary>
+    ''' This gives 15 slots (0 to 14), while kagitlarkapaliyan below has 27 (0 to 26). Loops over
+    ''' them need different limits.
+    ''' </summary>
+    Public kagitlarkapalidik(14) As System.Windows.Forms.PictureBox
+    Public kagitlarkapaliyan(26) As System.Windows.Forms.PictureBox
+    Public kagitlarkoz(4) As System.Windows.Forms.PictureBox
+    Public kagitlaroyun(4) As System.Windows.Forms.PictureBox
+    'koz için seçme işareti
+    Public kozsec(4) As System.Windows.Forms.PictureBox
+    'bütün oyuncuresimleri burada beklenecek
+    Public tumoyuncuresimler(29) As System.Windows.Forms.PictureBox
+
+    ''' <summary>
+    ''' This attribute makes the debugger step over the constructor.
+    ''' </summary>
+    <DebuggerNonUserCode()>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+        ' Components are released only on an explicit Dispose call. On the finalizer path
+        ' (Disposing False), other managed objects may already be finalized, so they are left
+        ' alone.
+        If Disposing Then
+            If components IsNot Nothing Then
+                components.Dispose()
+            End If
+        End If
+        ' This runs on both paths, so the base Form always does its own cleanup.
+        MyBase.Dispose(Disposing)
+    End Sub
+
+    ''' <summary>
+    ''' WithEvents lets handlers attach through Handles clauses. Assigning a new control to one of
+    ''' these fields moves those handlers to the new control.
+    ''' </summary>
+    Public WithEvents moyeni As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mocizgi As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mocikis As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents moyun As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents maoyun As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents makart As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mazemin As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mayarlar As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mynasil As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mycizgi As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mybattak As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents myardım As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents Timer1 As System.Windows.Forms.Timer
+    Public WithEvents Text1 As System.Windows.Forms.TextBox
+    Public WithEvents _Image5_4 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_4 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_3 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_2 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image6_1 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image5_3 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image5_2 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image5_1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' This is an ActiveX wrapper. The COM control must be registered on the machine, or creating
+    ''' it fails.
+    ''' </summary>
+    Public WithEvents Slider1 As Axmscomctl.AxSlider
+    Public WithEvents _Image11_4 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image11_3 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image11_2 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image11_1 As System.Windows.Forms.PictureBox
+    Public WithEvents ShockwaveFlash1 As AxShockwaveFlashObjects.AxShockwaveFlash
+    Public WithEvents Image10 As System.Windows.Forms.PictureBox
+    Public WithEvents Image9 As System.Windows.Forms.PictureBox
+    Public WithEvents Image8 As System.Windows.Forms.PictureBox
+    Public WithEvents Image7 As System.Windows.Forms.PictureBox
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents _Label1_2 As System.Windows.Forms.Label
+    Public WithEvents _Label2_2 As System.Windows.Forms.Label
+    Public WithEvents _Label3_2 As System.Windows.Forms.Label
+    Public WithEvents _Label4_2 As System.Windows.Forms.Label
+    Public WithEvents _Label1_1 As System.Windows.Forms.Label
+    Public WithEvents _Label2_1 As System.Windows.Forms.Label
+    Public WithEvents _Label3_1 As System.Windows.Forms.Label
+    Public WithEvents _Label4_1 As System.Windows.Forms.Label
+    Public WithEvents _Image3_14 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_26 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_25 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_24 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_23 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_22 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_21 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_20 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_19 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_18 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_17 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_16 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_15 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_14 As System.Windows.Forms.PictureBox
+    Public WithEvents _Image4_13 As System.Windows.Forms.PictureBox
+
+End Class
