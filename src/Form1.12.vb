@@ -9,7 +9,7 @@ Partial Friend Class Form1
     ''' <summary>
     ''' Call Initialize before using cakar; until then the array is Nothing and indexing it throws.
     ''' </summary>
-    Private Structure el
+    Public Structure el
         Public kacalır, kozu, kacaldi As Byte
         Public ismi As String
         Public cakabilir As Boolean
@@ -37,7 +37,7 @@ Partial Friend Class Form1
         End Sub
     End Structure
 
-    Private Structure kart
+    Public Structure kart
         Public deger, cins As Byte
         Public koz, ciktimi As Boolean
         Public nerde As Byte
@@ -117,11 +117,6 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    ''' <summary>
-    ''' The ANSI entry point converts both strings to the system code page, so characters outside it
-    ''' may not reach the call intact.
-    ''' </summary>
-    Private Declare Function URLDownloadToFile Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller As Integer, ByVal szURL As String, ByVal szFileName As String, ByVal dwReserved As Integer, ByVal lpfncb As Integer) As Integer
 
     Public Function DownloadFile(ByRef url As String, ByRef LocalFileName As String) _
     As Boolean

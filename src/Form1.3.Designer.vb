@@ -699,6 +699,10 @@ Partial Class Form1
         Me.Slider1.Location = New System.Drawing.Point(5, 19)
         Me.Slider1.Name = "Slider1"
         Me.Slider1.OcxState = CType(resources.GetObject("Slider1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.Slider1.Maximum = 2000
+        Me.Slider1.LargeChange = 500
+        Me.Slider1.SmallChange = 100
+        Me.Slider1.Value = 600
         Me.Slider1.Size = New System.Drawing.Size(165, 29)
         Me.Slider1.TabIndex = 17
         '
@@ -2924,6 +2928,10 @@ Partial Class Form1
         Me.AxSlider1.Location = New System.Drawing.Point(6, 76)
         Me.AxSlider1.Name = "AxSlider1"
         Me.AxSlider1.OcxState = CType(resources.GetObject("AxSlider1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxSlider1.Maximum = 3000
+        Me.AxSlider1.LargeChange = 500
+        Me.AxSlider1.SmallChange = 100
+        Me.AxSlider1.Value = 1500
         Me.AxSlider1.Size = New System.Drawing.Size(165, 29)
         Me.AxSlider1.TabIndex = 176
         '
