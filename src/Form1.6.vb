@@ -212,6 +212,8 @@ Partial Friend Class Form1
         _Label2_0.ForeColor = System.Drawing.ColorTranslator.FromOle(&H0)
         _Label3_0.ForeColor = System.Drawing.ColorTranslator.FromOle(&H0)
         _Label4_0.ForeColor = System.Drawing.ColorTranslator.FromOle(&H0)
+        ' The trick's winner, set by elikimaldi, leads the next one.
+        GoTo 200
     End Sub
 
 

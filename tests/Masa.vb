@@ -141,12 +141,13 @@ Friend Module Masa
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' Oyuncunun (1 ya da eli ortak alınmışsa 3) kartlarına sırayla çift tıklar; ilk kabul edileni döndürür.
+    ' Oyuncunun (1 ya da eli ortak alınmışsa 3) kartlarına sırayla çift tıklar; uyarı almayan ilk kartı döndürür.
     Public Function KartAt(ByVal f As Form1, ByVal kim As Integer) As Integer
         For i = 2 To 53
             If f.kagit(i).nerde = kim Then
+                Dim red = Mesajlar.Where(Function(m) m = "Lütfen doğru kağıt atınız!!!").Count()
                 CiftTikla(f.kagitlar(i))
-                If f.kagit(i).nerde <> kim Then Return i
+                If Mesajlar.Where(Function(m) m = "Lütfen doğru kağıt atınız!!!").Count() = red Then Return i
             End If
         Next
         Return 0
