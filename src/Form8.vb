@@ -14,8 +14,8 @@ Friend Class Form8
         Dim ad4 As String
         Dim desen As Byte
         Dim zemin As String 'vb renk yapısını bizim kullanacağımız RGB yapsına dönüştürülecek
-        Dim elsayisi As String
         Dim oyuncular() As Byte
+        Dim elsayisi As String
         Sub Initialize()
             ReDim hizlar(3)
             ReDim oyuncular(4)
@@ -122,6 +122,8 @@ Friend Class Form8
       
         Dim dosya As String
         dosya = OpenFileDialog1.FileName
+        ' A file that isn't a picture fails here, before any slot's picture is released.
+        Image.FromFile(dosya).Dispose()
         ' kul is set to 1 to 4 by the link label that opened the dialog.
         If kul = 1 Then
             ' After a picture has been loaded with Image.FromFile, its file stays open until the
@@ -177,16 +179,16 @@ Friend Class Form8
             End If
 
         If kul = 1 And Dir(CurDir() + "\resim1.jpg") <> "" Then
-            _Image1_26.Image = Image.FromFile(CurDir() + "\resim1.jpg")
+            _Image1_26.Image = Image.FromFile(IO.Path.Combine(CurDir(), "resim1.jpg"))
         End If
         If kul = 2 And Dir(CurDir() + "\resim2.jpg") <> "" Then
-            _Image1_27.Image = Image.FromFile(CurDir() + "\resim2.jpg")
+            _Image1_27.Image = Image.FromFile(IO.Path.Combine(CurDir(), "resim2.jpg"))
         End If
         If kul = 3 And Dir(CurDir() + "\resim3.jpg") <> "" Then
-            _Image1_28.Image = Image.FromFile(CurDir() + "\resim3.jpg")
+            _Image1_28.Image = Image.FromFile(IO.Path.Combine(CurDir(), "resim3.jpg"))
         End If
         If kul = 4 And Dir(CurDir() + "\resim4.jpg") <> "" Then
-            _Image1_29.Image = Image.FromFile(CurDir() + "\resim4.jpg")
+            _Image1_29.Image = Image.FromFile(IO.Path.Combine(CurDir(), "resim4.jpg"))
         End If
         Catch
             ' Any failure in the copy or the load ends up here with the same message.

@@ -102,7 +102,7 @@ Friend Module Masa
         If Not acildi Then
             acildi = True
             Directory.CreateDirectory(Klasor)
-            Cocuk("kapat")
+            AyriSurec("kapat")
             Directory.SetCurrentDirectory(Klasor)
             Global.BaTTaK.My.MyProject.Forms.Form1.Show()
             Application.DoEvents()
@@ -119,7 +119,7 @@ Friend Module Masa
     End Function
 
     ' Bu test programını, programın kendisi gibi ayrı bir süreçte çalıştırır (Cocuk.Main).
-    Public Function Cocuk(ByVal ParamArray args As String()) As String
+    Public Function AyriSurec(ByVal ParamArray args As String()) As String
         Dim bilgi As New ProcessStartInfo("mono", """" & GetType(Masa).Assembly.Location & """ " & String.Join(" ", args)) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = Klasor}
         Using p = Process.Start(bilgi)

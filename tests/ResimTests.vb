@@ -1,0 +1,75 @@
+Imports System.IO
+Imports System.Linq
+Imports System.Reflection
+Imports BaTTaK
+
+Public Class ResimTests
+    ' Değiştir bağlantısı dosya penceresini açar; dosya seçilip Aç'a basılmış gibi FileOk olur.
+    ' (Mono'nun dosya penceresi, küçük resim iş parçacığı yüzünden test altında kilitlenebiliyor.)
+    Private Shared Sub DosyaSec(ByVal bag As LinkLabel, ByVal dosya As String)
+        Dim d As FileDialog = Resimler().OpenFileDialog1
+        Dim acildi = False
+        Masa.Adim = Sub()
+                        Dim pencere As Form = GetType(CommonDialog).GetField("form", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
+                        If pencere IsNot Nothing AndAlso pencere.Visible Then
+                            acildi = True
+                            pencere.DialogResult = DialogResult.Cancel
+                        End If
+                    End Sub
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(bag, {New LinkLabelLinkClickedEventArgs(bag.Links(0))})
+        Masa.Adim = AddressOf KozSec
+        Assert.True(acildi)
+        d.FileName = dosya
+        GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {New ComponentModel.CancelEventArgs()})
+    End Sub
+
+    <Fact>
+    Public Sub SecilenResimOyuncununOlurVeKaydedilir()
+        Run(Sub()
+                Dim f = Tablo()
+                CiftTikla(f.Image8)
+                Assert.True(Resimler().Visible)
+                Tikla(Resimler()._Image1_7)
+                Tikla(Resimler()._Image1_5)
+                Assert.Equal({5}, Enumerable.Range(1, 29).Where(Function(i) f.tumoyuncuresimler(i).BorderStyle = BorderStyle.Fixed3D).ToArray())
+                Resimler().Command1.PerformClick()
+                Assert.False(Resimler().Visible)
+                Assert.Same(f.tumoyuncuresimler(5).Image, f.Image8.Image)
+                Assert.Equal("5", f.oyuncuresimleri(2))
+            End Sub)
+        'bir sonraki açılış aynı resmi ve ayarları yükler
+        Dim acilis = AyriSurec("ac")
+        Assert.Contains("resimler=0,5,0,0", acilis)
+        Assert.Contains("elsayisi=1", acilis)
+        Assert.Contains("adlar=Zeki,Ozan,Deniz,Umut", acilis)
+        Assert.Contains("desen=2", acilis)
+        Assert.Contains("AxSlider1=2500", acilis)
+    End Sub
+
+    <Fact>
+    Public Sub KendiResmiYuklenirResimOlmayanReddedilir()
+        Run(Sub()
+                Dim f = Tablo()
+                CiftTikla(f.Image7)
+                'seçilen dosyalar resim uzantısız durur: dosya penceresi küçük resim yapmaya kalkmasın
+                Dim secim = Directory.CreateDirectory(Path.Combine(Klasor, "secim")).FullName
+                Dim dosya = Path.Combine(secim, "benim.resim")
+                Using b As New Bitmap(20, 10)
+                    b.Save(dosya, Imaging.ImageFormat.Png)
+                End Using
+                DosyaSec(Resimler().LinkLabel2, dosya)
+                Assert.True(File.Exists(Path.Combine(Klasor, "resim2.jpg")))
+                Assert.Equal(New Size(20, 10), Resimler()._Image1_27.Image.Size)
+
+                Dim yazi = Path.Combine(secim, "yazi.txt")
+                File.WriteAllText(yazi, "resim degil")
+                Mesajlar.Clear()
+                Dim onceki = Enumerable.Range(1, 29).Select(Function(i) f.tumoyuncuresimler(i).Image).ToArray()
+                DosyaSec(Resimler().LinkLabel3, yazi)
+                Assert.Equal({"Lütfen geçerli bir resim türü seçiniz. Önerilen *.jpg,*.gif,*.bmp"}, Mesajlar)
+                Assert.Equal(onceki, Enumerable.Range(1, 29).Select(Function(i) f.tumoyuncuresimler(i).Image).ToArray())
+                Resimler().Command2.PerformClick()
+                Assert.False(Resimler().Visible)
+            End Sub)
+    End Sub
+End Class
