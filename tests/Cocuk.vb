@@ -36,6 +36,15 @@ Friend Module Cocuk
                 f.AxSlider1.Value = 2500
                 f.CheckBox2.Checked = True
                 f.Close()
+            Case "son"
+                'oyun seçilen el sayısı kadar oynanır; devam edilmezse program biter
+                Zamanlayici()
+                Cevap = Function(soru) If(soru.Contains("devam etmek"), "No", OlaganCevap(soru))
+                f.moyeni.PerformClick()
+                Do
+                    Console.WriteLine("el " & Alan(f, "kacoldu"))
+                    KartAt(f, Sira(f))
+                Loop
             Case "ac"
                 Console.WriteLine("Slider1=" & f.Slider1.Value)
                 Console.WriteLine("AxSlider1=" & f.AxSlider1.Value)

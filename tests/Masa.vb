@@ -30,7 +30,7 @@ Friend Module Masa
 
     ' Seçili kozun resmine tıklar, sonra Tamam'a basar.
     Public Sub KozSec()
-        Dim f = Tablo()
+        Dim f = Global.BaTTaK.My.MyProject.Forms.Form1
         If f.Command1.Visible Then
             Tikla(f.kozsec(Koz))
             f.Command1.PerformClick()
@@ -123,15 +123,20 @@ Friend Module Masa
         Dim bilgi As New ProcessStartInfo("mono", """" & GetType(Masa).Assembly.Location & """ " & String.Join(" ", args)) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = Klasor}
         Using p = Process.Start(bilgi)
-            Dim cikti = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return cikti
+            Dim cikti = p.StandardOutput.ReadToEndAsync()
+            If Not p.WaitForExit(180000) Then p.Kill() : Return "bitmedi"
+            Return cikti.Result & "cikis=" & p.ExitCode
         End Using
     End Function
 
     Public Function Alan(ByVal f As Form1, ByVal ad As String) As Object
         Return GetType(Form1).GetField(ad, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
+
+    Public Sub Ata(ByVal f As Form1, ByVal ad As String, ByVal deger As Object)
+        Dim alan = GetType(Form1).GetField(ad, BindingFlags.NonPublic Or BindingFlags.Instance)
+        alan.SetValue(f, Convert.ChangeType(deger, alan.FieldType))
+    End Sub
 
     Public Sub Tikla(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

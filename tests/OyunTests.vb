@@ -142,11 +142,10 @@ Public Class OyunTests
 
     ' Bir eli sonuna kadar oynar; sonraki elin ihalesinden sonra döner.
     Private Shared Sub EliBitir(ByVal f As Form1)
-        Dim el As Integer = Alan(f, "kacinciel")
-        Do While CInt(Alan(f, "kacinciel")) = el And Sira(f) <> 0
+        Do
             Dim kim = Sira(f)
-            Assert.True(KartAt(f, kim) <> 0, String.Join(",", {"kim", kim, "kacoldu", Alan(f, "kacoldu"), "sira", Alan(f, "sirakimde"), "elikazanan", Alan(f, "elikazanan"), "herkez", Alan(f, "herkezatti"), "oacins", Alan(f, "oacins"), "oadeger", Alan(f, "oadeger"), "cakan", Alan(f, "cakankozundegeri"), "koz", Alan(f, "kozuncinsi"), Eldeki(f, 1), Eldeki(f, 2), Eldeki(f, 3), Eldeki(f, 4)}) & " el:" & String.Join(" ", Enumerable.Range(2, 52).Where(Function(i) f.kagit(i).nerde = kim).Select(Function(i) f.kagit(i).cins & "/" & f.kagit(i).deger)))
-        Loop
+            Assert.NotEqual(0, KartAt(f, kim))
+        Loop Until CInt(Alan(f, "kacoldu")) = 0 And Enumerable.Range(2, 52).All(Function(i) Not f.kagit(i).ciktimi)
     End Sub
 
     <Fact>
@@ -178,5 +177,22 @@ Public Class OyunTests
                     Ayarlar().ComboBox1.Text = "1"
                 End Try
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SecilenElSayisindanSonraOyunBiterDevamSorulur()
+        Run(Sub()
+                Dim f = YeniOyun()
+                Mesajlar.Clear()
+                EliBitir(f)
+                Assert.Contains("Oyun bitti devam etmek istiyor musunuz?", Mesajlar)
+                Assert.Equal(1, CInt(Alan(f, "kacinciel")))
+                Assert.Equal("0", f.Label13.Text)
+                Assert.Empty(f.ListBox2.Items)
+            End Sub)
+        'devam edilmezse program biter
+        Dim cikti = AyriSurec("son")
+        Assert.Contains("el 12", cikti)
+        Assert.EndsWith("cikis=0", cikti)
     End Sub
 End Class
