@@ -117,7 +117,6 @@ Partial Friend Class Form1
         End If
     End Sub
 
-
     Public Function DownloadFile(ByRef url As String, ByRef LocalFileName As String) _
     As Boolean
 

@@ -40,14 +40,7 @@ Public Class AyarTests
                     Ayarlar().HScroll1.Value = 1
                     Assert.All(f.kagitlarkapaliyan.Skip(1).Concat(f.kagitlarkapalidik.Skip(1)),
                                Sub(p) Assert.Equal(Color.DarkRed.ToArgb(), CType(p.Image, Bitmap).GetPixel(5, 5).ToArgb()))
-                    Masa.Adim = Sub()
-                                    For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        If d.GetType().Name = "DialogForm" Then
-                                            Ayarlar().ColorDialog1.Color = Color.Olive
-                                            d.DialogResult = DialogResult.OK
-                                        End If
-                                    Next
-                                End Sub
+                    Masa.Adim = RenkSec(Color.Olive)
                     Ayarlar().Command6.PerformClick()
                     Masa.Adim = AddressOf KozSec
                     Assert.Equal(Color.Olive.ToArgb(), f.BackColor.ToArgb())

@@ -12,14 +12,7 @@ Friend Module Cocuk
             Case "kapat"
                 'kullanıcı ayarları değiştirip masayı kapatır
                 Zamanlayici()
-                Adim = Sub()
-                           For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                               If d.GetType().Name = "DialogForm" Then
-                                   Ayarlar().ColorDialog1.Color = Color.Maroon
-                                   d.DialogResult = DialogResult.OK
-                               End If
-                           Next
-                       End Sub
+                Adim = RenkSec(Color.Maroon)
                 f.maoyun.PerformClick()
                 Ayarlar().ComboBox1.Text = "1"
                 Ayarlar().Slider1.Value = 0

@@ -133,6 +133,18 @@ Friend Module Masa
         Return GetType(Form1).GetField(ad, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
+    ' Renk penceresinde rengi seçip Tamam'a basar.
+    Public Function RenkSec(ByVal renk As Color) As Action
+        Return Sub()
+                   For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                       If d.GetType().Name = "DialogForm" Then
+                           Ayarlar().ColorDialog1.Color = renk
+                           d.DialogResult = DialogResult.OK
+                       End If
+                   Next
+               End Sub
+    End Function
+
     Public Sub Ata(ByVal f As Form1, ByVal ad As String, ByVal deger As Object)
         Dim alan = GetType(Form1).GetField(ad, BindingFlags.NonPublic Or BindingFlags.Instance)
         alan.SetValue(f, Convert.ChangeType(deger, alan.FieldType))
