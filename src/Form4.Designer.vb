@@ -110,7 +110,7 @@
         '
         Me.Label2.Location = New System.Drawing.Point(12, 56)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(120, 17)
+        Me.Label2.Size = New System.Drawing.Size(165, 17)
         Me.Label2.Text = "Oyun hızı (Hızlı - Yavaş)"
         '
         'Slider1

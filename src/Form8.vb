@@ -124,6 +124,7 @@ Friend Class Form8
         dosya = OpenFileDialog1.FileName
         ' A file that isn't a picture fails here, before any slot's picture is released.
         Image.FromFile(dosya).Dispose()
+        Dim eski As Image = Form1.tumoyuncuresimler(25 + kul).Image
         ' kul is set to 1 to 4 by the link label that opened the dialog.
         If kul = 1 Then
             ' After a picture has been loaded with Image.FromFile, its file stays open until the
@@ -190,6 +191,10 @@ Friend Class Form8
         If kul = 4 And Dir(CurDir() + "\resim4.jpg") <> "" Then
             _Image1_29.Image = Image.FromFile(IO.Path.Combine(CurDir(), "resim4.jpg"))
         End If
+        'atılan eski resmi gösteren koltuk yerin yeni resmini alır
+        For Each koltuk As PictureBox In New PictureBox() {Form1.Image10, Form1.Image8, Form1.Image9, Form1.Image7}
+            If koltuk.Image Is eski Then koltuk.Image = Form1.tumoyuncuresimler(25 + kul).Image
+        Next
         Catch
             ' Any failure in the copy or the load ends up here with the same message.
             MsgBox("Lütfen geçerli bir resim türü seçiniz. Önerilen *.jpg,*.gif,*.bmp")

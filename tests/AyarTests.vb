@@ -44,6 +44,7 @@ Public Class AyarTests
                     Ayarlar().Command6.PerformClick()
                     Masa.Adim = AddressOf KozSec
                     Assert.Equal(Color.Olive.ToArgb(), f.BackColor.ToArgb())
+                    Assert.All(Boyali(f), Sub(c) Assert.Equal(Color.Olive.ToArgb(), c.BackColor.ToArgb()))
                     'kapatılan pencere gizlenir, yeniden açılınca değerler yerindedir
                     Ayarlar().Close()
                     Assert.False(Ayarlar().IsDisposed)

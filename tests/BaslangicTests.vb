@@ -30,6 +30,7 @@ Public Class BaslangicTests
                 Assert.Equal(2500, f.AxSlider1.Value)
                 Assert.True(f.CheckBox2.Checked)
                 Assert.Equal(Color.Maroon.ToArgb(), f.BackColor.ToArgb())
+                Assert.All(Boyali(f), Sub(c) Assert.Equal(Color.Maroon.ToArgb(), c.BackColor.ToArgb()))
                 Assert.Equal(2, Ayarlar().HScroll1.Value)
                 Assert.Equal("1", Ayarlar().ComboBox1.Text)
                 Assert.Equal("Deniz", f.Label29.Text)

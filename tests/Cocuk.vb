@@ -47,6 +47,7 @@ Friend Module Cocuk
                 Console.WriteLine("desen=" & Ayarlar().HScroll1.Value)
                 Console.WriteLine("elsayisi=" & Ayarlar().ComboBox1.Text)
                 Console.WriteLine("resimler=" & String.Join(",", f.oyuncuresimleri.Skip(1)))
+                Console.WriteLine("koltuk3=" & f.Image9.Image.Size.ToString() & " yer29=" & Resimler()._Image1_29.Image.Size.ToString())
                 Environment.Exit(0)
         End Select
     End Sub

@@ -145,6 +145,12 @@ Friend Module Masa
                End Sub
     End Function
 
+    ' Tasarımda masanın renginde boyanmış çerçeve ve etiketler
+    Public Function Boyali(ByVal f As Form1) As Control()
+        Return {"Frame1", "Label5", "Label6", "Label7"}.Concat(From a In {1, 2, 3, 4} From b In {0, 1, 2} Select "_Label" & a & "_" & b) _
+            .Select(Function(ad) f.Controls.Find(ad, True)(0)).ToArray()
+    End Function
+
     Public Sub Ata(ByVal f As Form1, ByVal ad As String, ByVal deger As Object)
         Dim alan = GetType(Form1).GetField(ad, BindingFlags.NonPublic Or BindingFlags.Instance)
         alan.SetValue(f, Convert.ChangeType(deger, alan.FieldType))

@@ -35,6 +35,19 @@ Public Class OyunTests
             End Sub)
     End Sub
 
+    ' Masa tasarımdaki boyutlarıyla çizilir: insanın eli ihale yazısının altında, sağ panel pencerede.
+    <Fact>
+    Public Sub ElIhaleYazisininAltindaSagPanelPencereninIcinde()
+        Run(Sub()
+                Dim f = YeniOyun()
+                Dim ihale = f.RectangleToClient(f.Frame1.RectangleToScreen(f.Text1.Bounds))
+                Assert.All(Enumerable.Range(2, 52).Where(Function(i) f.kagit(i).nerde = 1),
+                           Sub(i) Assert.True(f.kagitlar(i).Top >= ihale.Bottom, f.kagitlar(i).Top & " < " & ihale.Bottom))
+                Assert.All(New Control() {f.TabControl1, f.GroupBox1, f.GroupBox2},
+                           Sub(c) Assert.True(f.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString()))
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub OnucdenFazlasiReddedilirVeTekrarSorulur()
         Run(Sub()

@@ -47,6 +47,36 @@ Public Class ResimTests
     End Sub
 
     <Fact>
+    Public Sub KendiResmiYenidenAcilistaKalirYenisiKoltugaGecer()
+        Dim secim = Directory.CreateDirectory(Path.Combine(Klasor, "secim")).FullName
+        Dim resim = Function(ad As String, boyut As Size) As String
+                        Using b As New Bitmap(boyut.Width, boyut.Height)
+                            b.Save(Path.Combine(secim, ad), Imaging.ImageFormat.Jpeg)
+                        End Using
+                        Return Path.Combine(secim, ad)
+                    End Function
+        Run(Sub()
+                Dim f = Tablo()
+                CiftTikla(f.Image9)
+                DosyaSec(Resimler().LinkLabel4, resim("ilk.resim", New Size(30, 12)))
+                Tikla(Resimler()._Image1_29)
+                Resimler().Command1.PerformClick()
+                Assert.Same(Resimler()._Image1_29.Image, f.Image9.Image)
+            End Sub)
+        'programı yeniden açan kullanıcı resmi koltukta ve yerinde bulur
+        Assert.Contains("koltuk3={Width=30, Height=12} yer29={Width=30, Height=12}", AyriSurec("ac"))
+        'koltuğun gösterdiği yere yeni resim yüklenince koltuk da onu gösterir
+        Run(Sub()
+                Dim f = Tablo()
+                CiftTikla(f.Image9)
+                DosyaSec(Resimler().LinkLabel4, resim("yeni.resim", New Size(14, 28)))
+                Assert.Equal(New Size(14, 28), Resimler()._Image1_29.Image.Size)
+                Assert.Same(Resimler()._Image1_29.Image, f.Image9.Image)
+                Resimler().Command2.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub KendiResmiYuklenirResimOlmayanReddedilir()
         Run(Sub()
                 Dim f = Tablo()
