@@ -55,6 +55,10 @@ Friend Class Form8
             ayar.oyuncular(4) = res
             Form1.oyuncuresimleri(4) = res
         End If
+        'öbür koltukların resimleri de Form1_FormClosed'daki gibi yazılır
+        For i As Integer = 1 To 4
+            ayar.oyuncular(i) = Form1.oyuncuresimleri(i)
+        Next
 
         ayar.hizlar(1) = Form1.Slider1.Value
         ayar.hizlar(2) = Form1.AxSlider1.Value

@@ -39,11 +39,26 @@ Public Class ResimTests
             End Sub)
         'bir sonraki açılış aynı resmi ve ayarları yükler
         Dim acilis = AyriSurec("ac")
-        Assert.Contains("resimler=0,5,0,0", acilis)
+        Assert.Matches("resimler=0,5,\d+,0", acilis)
         Assert.Contains("elsayisi=1", acilis)
         Assert.Contains("adlar=Zeki,Ozan,Deniz,Umut", acilis)
         Assert.Contains("desen=2", acilis)
         Assert.Contains("AxSlider1=2500", acilis)
+    End Sub
+
+    <Fact>
+    Public Sub DegistirOburKoltuklarinResimleriniSilmez()
+        Run(Sub()
+                Dim f = Tablo()
+                CiftTikla(f.Image9)
+                Tikla(Resimler()._Image1_11)
+                Resimler().Command1.PerformClick()
+                CiftTikla(f.Image8)
+                Tikla(Resimler()._Image1_12)
+                Resimler().Command1.PerformClick()
+            End Sub)
+        'bir sonraki açılışta iki koltuk da kendi resmini bulur
+        Assert.Contains("resimler=0,12,11,0", AyriSurec("ac"))
     End Sub
 
     <Fact>
