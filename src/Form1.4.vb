@@ -245,11 +245,12 @@ Partial Friend Class Form1
                 End If
             Next i
             ' Suit length dominates this score. For example, five cards summing 45 with an ace and
-            ' a king give 43.2 / 38.45 + 28 + 12 ≈ 41.1. On equal scores, the earlier suit wins.
-            aort = (eldekilerin0 * 0.96) / (t0 * 7.69) + (t0 * 8 * 0.7) + t0as * 8 * 0.3
-            aort1 = (eldekilerin1 * 0.96) / (t1 * 7.69) + (t1 * 8 * 0.7) + t1as * 8 * 0.3
-            aort2 = (eldekilerin2 * 0.96) / (t2 * 7.69) + (t2 * 8 * 0.7) + t2as * 8 * 0.3
-            aort3 = (eldekilerin3 * 0.96) / (t3 * 7.69) + (t3 * 8 * 0.7) + t3as * 8 * 0.3
+            ' a king give 43.2 / 38.45 + 28 + 12 ≈ 41.1. On equal scores, the earlier suit wins; a
+            ' suit with no card scores 0.
+            aort = (eldekilerin0 * 0.96) / (Math.Max(t0, 1) * 7.69) + (t0 * 8 * 0.7) + t0as * 8 * 0.3
+            aort1 = (eldekilerin1 * 0.96) / (Math.Max(t1, 1) * 7.69) + (t1 * 8 * 0.7) + t1as * 8 * 0.3
+            aort2 = (eldekilerin2 * 0.96) / (Math.Max(t2, 1) * 7.69) + (t2 * 8 * 0.7) + t2as * 8 * 0.3
+            aort3 = (eldekilerin3 * 0.96) / (Math.Max(t3, 1) * 7.69) + (t3 * 8 * 0.7) + t3as * 8 * 0.3
             If aort >= aort1 And aort >= aort2 And aort >= aort3 Then
                 aorij = "karo"
                 oyuncu(j).kozu = 1

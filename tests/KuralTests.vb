@@ -111,4 +111,20 @@ Public Class KuralTests
                 End Try
             End Sub)
     End Sub
+
+    ' 2. oyuncuda hiç sinek yok: koz yine de en güçlü renkten seçilir
+    <Fact>
+    Public Sub EksikRenkliElGucluRengiKozSecer()
+        Run(Sub()
+                Dim f = Tablo()
+                Dagit(f)
+                Dim el = {27, 26, 25, 24, 23, 22, 14, 13, 40, 39, 38, 37, 36}
+                For i = 2 To 53
+                    f.kagit(i).nerde = If(el.Contains(i), 2, 4)
+                Next
+                f.oyuncu(2).kozu = 4
+                f.dusun(2)
+                Assert.Equal(2, CInt(f.oyuncu(2).kozu))
+            End Sub)
+    End Sub
 End Class
