@@ -251,8 +251,8 @@ Partial Friend Class Form1
         If elialankacaldi = 13 Then
             ' The message depends on whether seat 1 took the final trick, but the name shown is
             ' the bidder's.
-            If elikazanan <> 1 Then bla = MsgBox(oyuncu(elialan).ismi & " King yaptı!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
-            If elikazanan = 1 Then bla = MsgBox("Mükemmel oynadın ve king yaptın!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
+            If geciciel <> 1 Then bla = MsgBox(oyuncu(elialan).ismi & " King yaptı!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
+            If geciciel = 1 Then bla = MsgBox("Mükemmel oynadın ve king yaptın!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
             king = True
         Else
             Label13.ForeColor = ColorTranslator.FromOle(0)

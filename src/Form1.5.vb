@@ -63,7 +63,7 @@ kazan1:
 
                     End If
                 End If
-                If istekli <> 0 Then
+                If istekli <> 1 Then
                     ' The pause keeps the red highlight visible before the labels reset.
                     Delay(900)
                 End If

@@ -114,15 +114,15 @@ Partial Friend Class Form1
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 27 To 15 Step -1
-            If kagit(i).nerde = karsi Or (kagit(i).nerde = sirakimde And kagit(i - 1).nerde = karsi) Then kak = i
+            If kagit(i).nerde = karsi Or (kagit(i).nerde = sirakimde And kagit(i - 1).nerde = karsi And kagit(i - 1).cins = kagit(i).cins) Then kak = i
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 40 To 28 Step -1
-            If kagit(i).nerde = karsi Or (kagit(i).nerde = sirakimde And kagit(i - 1).nerde = karsi) Then kuk = i
+            If kagit(i).nerde = karsi Or (kagit(i).nerde = sirakimde And kagit(i - 1).nerde = karsi And kagit(i - 1).cins = kagit(i).cins) Then kuk = i
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 53 To 41 Step -1
-            If kagit(i).nerde = karsi Or (kagit(i).nerde = sirakimde And kagit(i - 1).nerde = karsi) Then kek = i
+            If kagit(i).nerde = karsi Or (kagit(i).nerde = sirakimde And kagit(i - 1).nerde = karsi And kagit(i - 1).cins = kagit(i).cins) Then kek = i
             If kagit(i).ciktimi = False Then Exit For
         Next
 
@@ -296,26 +296,26 @@ Partial Friend Class Form1
         kupa = False
 
         For i = 14 To 2 Step -1
-            ' Each slot becomes our card one or two indices below the top unplayed card held
-            ' elsewhere. The i - 2 test runs second, so it wins when both match. At i = 2 this
-            ' reads kagit(0).
+            ' Each slot becomes our card of that suit one or two indices below the top unplayed
+            ' card held elsewhere. The i - 2 test runs second, so it wins when both match. At i = 2
+            ' this reads kagit(0).
             If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 1).nerde = sirakimde Then pd = i - 1
             If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 2).nerde = sirakimde Then pd = i - 2
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 27 To 15 Step -1
-            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 1).nerde = sirakimde Then ped = i - 1
-            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 2).nerde = sirakimde Then ped = i - 2
+            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 1).nerde = sirakimde And kagit(i - 1).cins = kagit(i).cins Then ped = i - 1
+            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 2).nerde = sirakimde And kagit(i - 2).cins = kagit(i).cins Then ped = i - 2
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 40 To 28 Step -1
-            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 1).nerde = sirakimde Then ctd = i - 1
-            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 2).nerde = sirakimde Then ctd = i - 2
+            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 1).nerde = sirakimde And kagit(i - 1).cins = kagit(i).cins Then ctd = i - 1
+            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 2).nerde = sirakimde And kagit(i - 2).cins = kagit(i).cins Then ctd = i - 2
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 53 To 41 Step -1
-            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 1).nerde = sirakimde Then cted = i - 1
-            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 2).nerde = sirakimde Then cted = i - 2
+            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 1).nerde = sirakimde And kagit(i - 1).cins = kagit(i).cins Then cted = i - 1
+            If kagit(i).ciktimi = False And kagit(i).nerde <> sirakimde And kagit(i - 2).nerde = sirakimde And kagit(i - 2).cins = kagit(i).cins Then cted = i - 2
             If kagit(i).ciktimi = False Then Exit For
         Next
 
@@ -404,18 +404,18 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 27 To 15 Step -1
-            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 1).nerde = karsi Then ped = i - 1
-            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 2).nerde = karsi Then ped = i - 2
+            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 1).nerde = karsi And kagit(i - 1).cins = kagit(i).cins Then ped = i - 1
+            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 2).nerde = karsi And kagit(i - 2).cins = kagit(i).cins Then ped = i - 2
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 40 To 28 Step -1
-            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 1).nerde = karsi Then ctd = i - 1
-            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 2).nerde = karsi Then ctd = i - 2
+            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 1).nerde = karsi And kagit(i - 1).cins = kagit(i).cins Then ctd = i - 1
+            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 2).nerde = karsi And kagit(i - 2).cins = kagit(i).cins Then ctd = i - 2
             If kagit(i).ciktimi = False Then Exit For
         Next
         For i = 53 To 41 Step -1
-            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 1).nerde = karsi Then cted = i - 1
-            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 2).nerde = karsi Then cted = i - 2
+            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 1).nerde = karsi And kagit(i - 1).cins = kagit(i).cins Then cted = i - 1
+            If kagit(i).nerde <> sirakimde And kagit(i).nerde <> karsi And kagit(i - 2).nerde = karsi And kagit(i - 2).cins = kagit(i).cins Then cted = i - 2
             If kagit(i).ciktimi = False Then Exit For
         Next
 

@@ -217,23 +217,23 @@ Partial Friend Class Form1
         ' The scan stops at the first unplayed card from the top. When the cards one and two below
         ' both belong to eliniacan, the lower one wins because it is assigned second.
         For ij = 14 To 2 Step -1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan Then en = ij - 1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan Then en = ij - 2
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan Then en = ij - 1
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan Then en = ij - 2
             If kagit(ij).ciktimi = False Then Exit For
         Next
         For ij = 27 To 15 Step -1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan Then en2 = ij - 1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan Then en2 = ij - 2
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan And kagit(ij - 1).cins = kagit(ij).cins Then en2 = ij - 1
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan And kagit(ij - 2).cins = kagit(ij).cins Then en2 = ij - 2
             If kagit(ij).ciktimi = False Then Exit For
         Next
         For ij = 40 To 28 Step -1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan Then en3 = ij - 1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan Then en3 = ij - 2
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan And kagit(ij - 1).cins = kagit(ij).cins Then en3 = ij - 1
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan And kagit(ij - 2).cins = kagit(ij).cins Then en3 = ij - 2
             If kagit(ij).ciktimi = False Then Exit For
         Next
         For ij = 53 To 41 Step -1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan Then en4 = ij - 1
-            If kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan Then en4 = ij - 2
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 1).nerde = eliniacan And kagit(ij - 1).cins = kagit(ij).cins Then en4 = ij - 1
+            If kagit(ij).ciktimi = False And kagit(ij).nerde <> sirakimde And kagit(ij).nerde <> eliniacan And kagit(ij - 2).nerde = eliniacan And kagit(ij - 2).cins = kagit(ij).cins Then en4 = ij - 2
             If kagit(ij).ciktimi = False Then Exit For
         Next
         If en = 0 And en2 = 0 And en3 = 0 And en4 = 0 Then
