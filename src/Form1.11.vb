@@ -15,9 +15,9 @@ Partial Friend Class Form1
     Private Sub Form1_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Initialize runs before hizlar and oyuncular are indexed.
         ayar.Initialize()
-        ' File number 1 and record 1 hold the whole ayarlar record; the path follows the current
-        ' directory, not the executable's folder.
-        FileOpen(1, CurDir.ToString & "\ayar.dat", OpenMode.Random)
+        ' File number 1 and record 1 hold the whole ayarlar record, with room for long names; the
+        ' path follows the current directory, not the executable's folder.
+        FileOpen(1, CurDir.ToString & "\ayar.dat", OpenMode.Random, RecordLength:=1024)
         ayar.hizlar(1) = Slider1.Value
         ayar.hizlar(2) = Me.AxSlider1.Value
         ' CheckState is stored as its number: 0 unchecked, 1 checked, 2 indeterminate.

@@ -75,9 +75,12 @@ Friend Class Form8
         ayar.elsayisi = Form4.ComboBox1.Text
         ' The path depends on the current directory, not on the program's folder. FilePut with
         ' record number 1 overwrites the first record each time.
-        FileOpen(1, CurDir() + "\ayar.dat", OpenMode.Random)
-        FilePut(1, ayar, 1) 'dosyaya yazma
-        FileClose() 'dosyayı kapat   
+        FileOpen(1, CurDir() + "\ayar.dat", OpenMode.Random, RecordLength:=1024)
+        Try
+            FilePut(1, ayar, 1) 'dosyaya yazma
+        Finally
+            FileClose() 'dosyayı kapat
+        End Try
         ' Hide keeps this form and its res and kul values for the next time it is shown.
         Me.Hide()
     End Sub

@@ -32,7 +32,11 @@ Public Class ResimTests
                 Tikla(Resimler()._Image1_7)
                 Tikla(Resimler()._Image1_5)
                 Assert.Equal({5}, Enumerable.Range(1, 29).Where(Function(i) f.tumoyuncuresimler(i).BorderStyle = BorderStyle.Fixed3D).ToArray())
+                'ad soyadıyla yazılmış isimler de kaydedilir
+                Dim isimler = {Ayarlar().Text1, Ayarlar().Text2, Ayarlar().Text3, Ayarlar().Text4}
+                For Each t In isimler : t.Text &= " Can Karaosmanoglu" : Next
                 Resimler().Command1.PerformClick()
+                For Each t In isimler : t.Text = t.Text.Split(" "c)(0) : Next
                 Assert.False(Resimler().Visible)
                 Assert.Same(f.tumoyuncuresimler(5).Image, f.Image8.Image)
                 Assert.Equal("5", f.oyuncuresimleri(2))
@@ -41,7 +45,7 @@ Public Class ResimTests
         Dim acilis = AyriSurec("ac")
         Assert.Matches("resimler=0,5,\d+,0", acilis)
         Assert.Contains("elsayisi=1", acilis)
-        Assert.Contains("adlar=Zeki,Ozan,Deniz,Umut", acilis)
+        Assert.Contains("adlar=Zeki Can Karaosmanoglu,Ozan Can Karaosmanoglu,Deniz Can Karaosmanoglu,Umut Can Karaosmanoglu", acilis)
         Assert.Contains("desen=2", acilis)
         Assert.Contains("AxSlider1=2500", acilis)
     End Sub
