@@ -25,6 +25,7 @@ Partial Class Form1
  Public WithEvents _Image3_4 As System.Windows.Forms.PictureBox
  Public WithEvents _Image3_3 As System.Windows.Forms.PictureBox
  Public WithEvents _Image3_2 As System.Windows.Forms.PictureBox
+ Public WithEvents _Image3_1 As System.Windows.Forms.PictureBox
  Public WithEvents _Image2_53 As System.Windows.Forms.PictureBox
  Public WithEvents _Image2_52 As System.Windows.Forms.PictureBox
  Public WithEvents _Image2_51 As System.Windows.Forms.PictureBox
@@ -77,6 +78,7 @@ Partial Class Form1
  Public WithEvents _Image2_4 As System.Windows.Forms.PictureBox
  Public WithEvents _Image2_3 As System.Windows.Forms.PictureBox
  Public WithEvents _Image2_2 As System.Windows.Forms.PictureBox
+ Public WithEvents _Label4_0 As System.Windows.Forms.Label
  Public WithEvents _Label2_0 As System.Windows.Forms.Label
  Public WithEvents _Label1_0 As System.Windows.Forms.Label
  Public WithEvents _Image1_53 As System.Windows.Forms.PictureBox
