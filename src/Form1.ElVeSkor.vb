@@ -184,7 +184,7 @@ Partial Friend Class Form1
         dagit()
         elkimeverildi()
         göster()
-        oyna_Renamed()
+        siraylaoyna()
     End Sub
     Sub skor()
         Dim bla As Object

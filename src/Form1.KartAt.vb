@@ -44,11 +44,11 @@ Partial Friend Class Form1
 		For i = (oacins * 13 + 1) To oacins * 13 - 11 Step -1
 			'2liklerin baslama indisi azalis
 			If Not kagit(i).ciktimi And kagit(i).deger > 4 And kagit(i).deger > oadeger Then
-				say.as_Renamed = i
+				say.as = i
 				say.papaz = i - 1
 				say.kiz = i - 2
 				say.bacak = i - 3
-				say.ikili = i - kagit(say.as_Renamed).deger + 2
+				say.ikili = i - kagit(say.as).deger + 2
 				bulsira = False
 				Exit For
 			End If
@@ -59,7 +59,7 @@ Partial Friend Class Form1
 		' Nothing can beat, or the led value is 14 or 15, so this throws the lowest card held in
 		' the suit.
 		If bulsira Or oadeger = 14 Or oadeger = 15 Then
-			For i = say.ikili To say.as_Renamed
+			For i = say.ikili To say.as
 				If kagit(i).nerde = sirakimde Then
 					kagitlaryan(i).Visible = False
 					kagitlar(i).Visible = True
@@ -79,8 +79,8 @@ Partial Friend Class Form1
 		' with the cheapest winning card, or else throws the lowest.
 		If herkezatti <> 3 Then
 			'önce karþýya atýlan hayat kartlarý görmek için önce as sonra papan
-			If kagit(say.as_Renamed).nerde = sirakimde And kagit(say.papaz).nerde = sirakarsi And herkezatti = 1 Then
-				For i = ortayaatilankagit To say.as_Renamed
+			If kagit(say.as).nerde = sirakimde And kagit(say.papaz).nerde = sirakarsi And herkezatti = 1 Then
+				For i = ortayaatilankagit To say.as
 					If kagit(i).nerde = sirakimde Then
 						ortayaatilankagit = i
 						oadeger = kagit(i).deger
@@ -99,7 +99,7 @@ Partial Friend Class Form1
 				Next
 			End If
 			'eðer rakibin elinde hayat yoksa
-			If kagit(say.as_Renamed).nerde = sirakimde And kagit(say.kiz).nerde <> sirakimde And oadeger < 6 And kagit(say.as_Renamed).deger = 14 And sirakarsi = 0 And herkezatti = 1 Then
+			If kagit(say.as).nerde = sirakimde And kagit(say.kiz).nerde <> sirakimde And oadeger < 6 And kagit(say.as).deger = 14 And sirakarsi = 0 And herkezatti = 1 Then
 				Dim rastgele As Single
 				Randomize()
 				' rastgele falls in [0, 10), so it can never exceed the threshold of 11 set for
@@ -111,7 +111,7 @@ Partial Friend Class Form1
 				Dim sirakacmayok As Byte = 0
 				Dim elacandaki As Byte = 0
 				Dim acmasiyuksek As Single = 3.5
-				For i = say.ikili To say.as_Renamed
+				For i = say.ikili To say.as
 					If Not kagit(i).ciktimi Then
 						sivribu += 1
 					End If
@@ -150,9 +150,9 @@ Partial Friend Class Form1
 					acmasiyuksek = 11
 				End If
 				' Besides the random test, it needs more than 11 unplayed cards between say.ikili
-				' and say.as_Renamed.
+				' and say.as.
 				If rastgele > acmasiyuksek And sivribu > 11 Then
-					For i = ortayaatilankagit To say.as_Renamed
+					For i = ortayaatilankagit To say.as
 						If kagit(i).nerde = sirakimde Then
 							ortayaatilankagit = i
 							oadeger = kagit(i).deger
@@ -176,7 +176,7 @@ Partial Friend Class Form1
 			Dim ortayadushmankarti As Byte = 0
 			'sýradaki oyuncu diðeri tarafýndan tutulmuþ kartlardann ortaya atýyor
 			If eliniacan = sirakimde + 1 Or (sirakimde = 4 And eliniacan = 1) Then
-				For i = say.ikili To say.as_Renamed
+				For i = say.ikili To say.as
 					If kagit(i).nerde = eliniacan Then
 						' Because indices rise with rank, this ends as the highest card eliniacan
 						' holds here if that card beats oadeger. Otherwise it ends as 1, and it
@@ -199,7 +199,7 @@ Partial Friend Class Form1
 					Next
 				End If
 				If ortayadushmankarti = 0 Then ortayadushmankarti = 1 'ilk önce üstünlðü göremek için1 deðerini verdik
-				For i = ortayaatilankagit To say.as_Renamed
+				For i = ortayaatilankagit To say.as
 					' A value of 1 means any held card is thrown, the first from ortayaatilankagit
 					' upward.
 					If kagit(i).nerde = sirakimde And (ortayadushmankarti > 1 And kagit(i).deger > ortayadushmankarti Or ortayadushmankarti = 1) Then
@@ -226,14 +226,14 @@ Partial Friend Class Form1
 			Dim bunupass As Byte = 0
 			'sikintiya düþtü bu yüzden ortasya atýyor
 			If eliniacan = sirakimde - 1 Or (sirakimde = 1 And eliniacan = 4) Then
-				For i = say.ikili To say.as_Renamed
+				For i = say.ikili To say.as
 					If kagit(i).nerde = eliniacan And kagit(i).deger > oadeger Then
 						bunupass = i
 					End If
 					Application.DoEvents()
 				Next
 				'eliniacanýn dusmani kartý varsa onu ortaya atar ve off.et odeðerini eliniza gore ver
-				For i = ortayaatilankagit To say.as_Renamed
+				For i = ortayaatilankagit To say.as
 					' This keeps the last unplayed card above ortayaatilankagit that neither this
 					' seat nor eliniacan holds.
 					If i <> ortayaatilankagit And kagit(i).nerde <> sirakimde And kagit(i).nerde <> eliniacan And Not kagit(i).ciktimi Then
@@ -246,7 +246,7 @@ Partial Friend Class Form1
 				'kartlarý elinda varmý diye ksmaya gidildi iken elindeki kartlardan ilkini ortaya atarsa
 				'hiçbirþey olmadý bunun sonuca baðlayalým diye burayý yaptýk
 				If kartpassmi <> 0 Then
-					For i = kartpassmi To say.as_Renamed
+					For i = kartpassmi To say.as
 						If kagit(i).nerde = sirakimde And kagit(i).deger > oadeger Then
 							ortayaatilankagit = i
 							oadeger = kagit(i).deger
@@ -265,7 +265,7 @@ Partial Friend Class Form1
 					Next
 				End If
 				If kartpassmi = 0 And bunupass <> 0 Then
-					For i = ortayaatilankagit To say.as_Renamed
+					For i = ortayaatilankagit To say.as
 						If kagit(i).nerde = sirakimde And kagit(i).deger > oadeger Then
 							ortayaatilankagit = i
 							oadeger = kagit(i).deger
@@ -285,7 +285,7 @@ Partial Friend Class Form1
 				End If
 			End If
 			'sirada olanýn Elinde bacaklý vur yoo krzkes vur 12 ve Asý varsa vurur
-			If oadeger < 12 And kagit(say.as_Renamed).nerde = sirakimde And kagit(say.as_Renamed).deger = 14 And kagit(say.papaz).nerde <> sirakarsi And kagit(say.kiz).nerde = sirakimde And (kagit(say.papaz).nerde <> eliniacan Or elacanoynadi) Then
+			If oadeger < 12 And kagit(say.as).nerde = sirakimde And kagit(say.as).deger = 14 And kagit(say.papaz).nerde <> sirakarsi And kagit(say.kiz).nerde = sirakimde And (kagit(say.papaz).nerde <> eliniacan Or elacanoynadi) Then
 				Dim rastgele As Single
 				Randomize()
 				' When yukselt is False, rastgele is forced to 1, which never passes 4.8. So
@@ -313,22 +313,22 @@ Partial Friend Class Form1
 			End If
 			' Play the top card unless the partner holds the next one and fewer than two cards are
 			' down.
-			If kagit(say.as_Renamed).nerde = sirakimde And (kagit(say.papaz).nerde <> sirakarsi Or (kagit(say.papaz).nerde = sirakarsi And herkezatti > 1)) Then
-				ortayaatilankagit = say.as_Renamed
-				oadeger = kagit(say.as_Renamed).deger
+			If kagit(say.as).nerde = sirakimde And (kagit(say.papaz).nerde <> sirakarsi Or (kagit(say.papaz).nerde = sirakarsi And herkezatti > 1)) Then
+				ortayaatilankagit = say.as
+				oadeger = kagit(say.as).deger
 				geciciel = sirakimde
-				kagitlaryan(say.as_Renamed).Visible = False
-				kagitlar(say.as_Renamed).Visible = True
-				kagitlar(say.as_Renamed).BringToFront()
-				kagitlar(say.as_Renamed).Top = karty
-				kagitlar(say.as_Renamed).Left = kartx
-				kagit(say.as_Renamed).nerde = 5
-				kagit(say.as_Renamed).ciktimi = True
+				kagitlaryan(say.as).Visible = False
+				kagitlar(say.as).Visible = True
+				kagitlar(say.as).BringToFront()
+				kagitlar(say.as).Top = karty
+				kagitlar(say.as).Left = kartx
+				kagit(say.as).nerde = 5
+				kagit(say.as).ciktimi = True
 				kartsirala()
 				Delay(Slider1.Value)
 				Exit Sub
 			End If
-			If kagit(say.papaz).nerde = sirakimde And Not kagit(say.as_Renamed).ciktimi And kagit(say.as_Renamed).nerde <> sirakarsi Then
+			If kagit(say.papaz).nerde = sirakimde And Not kagit(say.as).ciktimi And kagit(say.as).nerde <> sirakarsi Then
 				' Indices are compared instead of values. This is equivalent only because both
 				' indices are in the same suit.
 				For i = say.bacak To say.ikili Step -1
@@ -352,7 +352,7 @@ Partial Friend Class Form1
 					End If
 					Application.DoEvents()
 				Next
-			ElseIf kagit(say.papaz).nerde = sirakimde And (kagit(say.as_Renamed).ciktimi Or (kagit(say.as_Renamed).nerde = sirakarsi And herkezatti > 1)) Then
+			ElseIf kagit(say.papaz).nerde = sirakimde And (kagit(say.as).ciktimi Or (kagit(say.as).nerde = sirakarsi And herkezatti > 1)) Then
 				kagitlaryan(say.papaz).Visible = False
 				kagitlar(say.papaz).Visible = True
 				ortayaatilankagit = say.papaz
@@ -366,7 +366,7 @@ Partial Friend Class Form1
 				kartsirala()
 				Delay(Slider1.Value)
 				Exit Sub
-			ElseIf kagit(say.kiz).nerde = sirakimde And kagit(say.papaz).ciktimi And kagit(say.as_Renamed).ciktimi Then
+			ElseIf kagit(say.kiz).nerde = sirakimde And kagit(say.papaz).ciktimi And kagit(say.as).ciktimi Then
 				kagitlaryan(say.kiz).Visible = False
 				kagitlar(say.kiz).Visible = True
 				ortayaatilankagit = say.kiz
@@ -380,7 +380,7 @@ Partial Friend Class Form1
 				kartsirala()
 				Delay(Slider1.Value)
 				Exit Sub
-			ElseIf kagit(say.kiz).nerde = sirakimde And (Not kagit(say.papaz).ciktimi Or Not kagit(say.as_Renamed).ciktimi) Then
+			ElseIf kagit(say.kiz).nerde = sirakimde And (Not kagit(say.papaz).ciktimi Or Not kagit(say.as).ciktimi) Then
 				For i = say.bacak To say.ikili Step -1
 					If kagit(i).nerde = sirakimde Then
 						If kagit(i).deger > oadeger Then
@@ -403,7 +403,7 @@ Partial Friend Class Form1
 					Application.DoEvents()
 				Next
 			End If
-			If kagit(say.bacak).nerde = sirakimde And kagit(say.kiz).ciktimi And kagit(say.papaz).ciktimi And kagit(say.as_Renamed).ciktimi Then
+			If kagit(say.bacak).nerde = sirakimde And kagit(say.kiz).ciktimi And kagit(say.papaz).ciktimi And kagit(say.as).ciktimi Then
 				If kagit(say.bacak).deger > oadeger Then
 					ortayaatilankagit = say.bacak
 					oadeger = kagit(say.bacak).deger
@@ -424,7 +424,7 @@ Partial Friend Class Form1
 sonkartlar:
 		' Ascending indices mean ascending values, so the first match is the cheapest card that
 		' still wins.
-		For i = ortayaatilankagit To say.as_Renamed
+		For i = ortayaatilankagit To say.as
 			If kagit(i).nerde = sirakimde And kagit(i).deger > oadeger Then
 				ortayaatilankagit = i
 				oadeger = kagit(i).deger
@@ -443,7 +443,7 @@ sonkartlar:
 			Application.DoEvents()
 		Next
 		' No winning card, so throw the lowest held card without changing the trick's top card.
-		For i = say.ikili To say.as_Renamed
+		For i = say.ikili To say.as
 			If kagit(i).nerde = sirakimde Then
 				kagitlaryan(i).Visible = False
 				kagitlar(i).Visible = True

@@ -185,7 +185,7 @@ Partial Friend Class Form1
                 ' elikimaldi settles the trick.
                 If herkezatti <> 4 Then
                     sirakimde = sirakimde + 1
-                    oyna_Renamed()
+                    siraylaoyna()
                 Else
                     elikimaldi()
                     ' After 13 tricks elkimde moves to the next seat, wrapping 4 to 1, and
@@ -198,7 +198,7 @@ Partial Friend Class Form1
                         End If
                         elbaslat()
                     End If
-                    oyna_Renamed()
+                    siraylaoyna()
                 End If
                 Exit Sub
             End If
@@ -314,7 +314,7 @@ Partial Friend Class Form1
             If sonrakiyaz = 5 Then
                 If herkezatti <> 4 Then
                     sirakimde = sirakimde + 1
-                    oyna_Renamed()
+                    siraylaoyna()
                 Else
                     elikimaldi()
                     If kacoldu = 13 Then
@@ -325,7 +325,7 @@ Partial Friend Class Form1
                         End If
                         elbaslat()
                     End If
-                    oyna_Renamed()
+                    siraylaoyna()
                 End If
             End If
         End If

@@ -96,7 +96,7 @@ Partial Friend Class Form1
         End Select
     End Sub
 
-    Sub oyna_Renamed()
+    Sub siraylaoyna()
         Dim i, i0 As Object
         On Error Resume Next
         Application.DoEvents()
@@ -128,15 +128,15 @@ Partial Friend Class Form1
 
                 If oyuncu(i).cakabilir = False Then
                     ' The suit bounds come from the card in the middle. For card 20 the range is
-                    ' 15 to 27, so as_Renamed is 27, bacak is 24 and ikili is 15.
+                    ' 15 to 27, so as is 27, bacak is 24 and ikili is 15.
                     If ortayaatilankagit > 1 And ortayaatilankagit < 15 Then _
-       say.as_Renamed = 14 : say.papaz = 13 : say.kiz = 12 : say.bacak = 11 : say.ikili = 2 : kartat()
+       say.as = 14 : say.papaz = 13 : say.kiz = 12 : say.bacak = 11 : say.ikili = 2 : kartat()
                     If ortayaatilankagit > 14 And ortayaatilankagit < 28 Then _
-       say.as_Renamed = 27 : say.papaz = 26 : say.kiz = 25 : say.bacak = 24 : say.ikili = 15 : kartat()
+       say.as = 27 : say.papaz = 26 : say.kiz = 25 : say.bacak = 24 : say.ikili = 15 : kartat()
                     If ortayaatilankagit > 27 And ortayaatilankagit < 41 Then _
-       say.as_Renamed = 40 : say.papaz = 39 : say.kiz = 38 : say.bacak = 37 : say.ikili = 28 : kartat()
+       say.as = 40 : say.papaz = 39 : say.kiz = 38 : say.bacak = 37 : say.ikili = 28 : kartat()
                     If ortayaatilankagit > 40 And ortayaatilankagit < 54 Then _
-       say.as_Renamed = 53 : say.papaz = 52 : say.kiz = 51 : say.bacak = 50 : say.ikili = 41 : kartat()
+       say.as = 53 : say.papaz = 52 : say.kiz = 51 : say.bacak = 50 : say.ikili = 41 : kartat()
                     ' herkezatti counts the cards in the current trick, and the fourth card ends
                     ' it.
                     herkezatti = herkezatti + 1

@@ -45,7 +45,7 @@ Partial Friend Class Form1
     End Structure
 
     Private Structure oyna
-        Public as_Renamed, papaz, kiz, bacak, ikili As Byte
+        Public [as], papaz, kiz, bacak, ikili As Byte
     End Structure
 
 
@@ -87,7 +87,7 @@ Partial Friend Class Form1
         dagit()
         elkimeverildi()
         göster()
-        oyna_Renamed()
+        siraylaoyna()
 
     End Sub
 
