@@ -12,7 +12,7 @@ Partial Friend Class Form1
     ''' upward, so the lowest index of suit 1 is tried before anything in suit 2.
     ''' </summary>
     Sub caktir(ByVal karsi As Byte)
-        Dim usteduse, asil As Single
+        Dim karty, kartx As Single
         Dim kupa, maca, karo, sinek As Boolean
         Dim kek, kak, kok, kuk As Byte
         Dim i As Integer
@@ -23,13 +23,13 @@ Partial Friend Class Form1
         ' Sets the table position for the led card by seat. A sirakimde outside 1 to 4 leaves both
         ' Left and Top at 0. The same block recurs in every routine.
         If sirakimde = 2 Then
-            asil = 400 : usteduse = 196.666
+            kartx = 400 : karty = 196.666
         ElseIf sirakimde = 3 Then
-            asil = 356.666 : usteduse = 163.333
+            kartx = 356.666 : karty = 163.333
         ElseIf sirakimde = 4 Then
-            asil = 313.333 : usteduse = 196.666
+            kartx = 313.333 : karty = 196.666
         ElseIf sirakimde = 1 Then
-            asil = 356.666 : usteduse = 213.333
+            kartx = 356.666 : karty = 213.333
         End If
 
         maca = False
@@ -64,7 +64,7 @@ Partial Friend Class Form1
                     kagitlaryan(i).Visible = False
                     kagitlar(i).Visible = True
                     kagitlar(i).BringToFront()
-                    kagitlar(i).Top = usteduse : kagitlar(i).Left = asil
+                    kagitlar(i).Top = karty : kagitlar(i).Left = kartx
                     kagit(i).nerde = 5 : kagit(i).ciktimi = True
                     oynamadim = False
                     Exit For
@@ -78,7 +78,7 @@ Partial Friend Class Form1
     ''' </summary>
     Sub ortakkontrol(ByVal karsi As Byte)
 
-        Dim usteduse, asil As Single
+        Dim karty, kartx As Single
         Dim kupa, maca, karo, sinek As Boolean
 
         Dim kek, kak, kok, kuk As Byte
@@ -90,13 +90,13 @@ Partial Friend Class Form1
 
         System.Windows.Forms.Application.DoEvents()
         If sirakimde = 2 Then
-            asil = 400 : usteduse = 196.666
+            kartx = 400 : karty = 196.666
         ElseIf sirakimde = 3 Then
-            asil = 356.666 : usteduse = 163.333
+            kartx = 356.666 : karty = 163.333
         ElseIf sirakimde = 4 Then
-            asil = 313.333 : usteduse = 196.666
+            kartx = 313.333 : karty = 196.666
         ElseIf sirakimde = 1 Then
-            asil = 356.666 : usteduse = 213.333
+            kartx = 356.666 : karty = 213.333
         End If
 
         oynamadim = True
@@ -141,7 +141,7 @@ Partial Friend Class Form1
                             kagitlaryan(n).Visible = False
                             kagitlar(n).Visible = True
                             kagitlar(n).BringToFront()
-                            kagitlar(n).Top = usteduse : kagitlar(n).Left = asil
+                            kagitlar(n).Top = karty : kagitlar(n).Left = kartx
                             kagit(n).nerde = 5 : kagit(n).ciktimi = True
                             oynamadim = False
                             Exit Sub
@@ -160,7 +160,7 @@ Partial Friend Class Form1
                         kagitlaryan(n).Visible = False
                         kagitlar(n).Visible = True
                         kagitlar(n).BringToFront()
-                        kagitlar(n).Top = usteduse : kagitlar(n).Left = asil
+                        kagitlar(n).Top = karty : kagitlar(n).Left = kartx
                         kagit(n).nerde = 5 : kagit(n).ciktimi = True
                         oynamadim = False
                         Exit Sub
@@ -175,20 +175,20 @@ Partial Friend Class Form1
     ''' player has its cakar flag set.
     ''' </summary>
     Sub elkontrol(ByVal karsi As Byte)
-        Dim asil, usteduse As Single
+        Dim kartx, karty As Single
         Dim kupa, maca, karo, sinek As Boolean
         Dim kek, kak, kok, kuk As Byte
         Dim i, n As Integer
         kek = 0 : kak = 0 : kok = 0 : kuk = 0
         System.Windows.Forms.Application.DoEvents()
         If sirakimde = 2 Then
-            asil = 400 : usteduse = 196.666
+            kartx = 400 : karty = 196.666
         ElseIf sirakimde = 3 Then
-            asil = 356.666 : usteduse = 163.333
+            kartx = 356.666 : karty = 163.333
         ElseIf sirakimde = 4 Then
-            asil = 313.333 : usteduse = 196.666
+            kartx = 313.333 : karty = 196.666
         ElseIf sirakimde = 1 Then
-            asil = 356.666 : usteduse = 213.333
+            kartx = 356.666 : karty = 213.333
         End If
 
         oynamadim = True
@@ -249,7 +249,7 @@ Partial Friend Class Form1
                         kagitlaryan(n).Visible = False
                         kagitlar(n).Visible = True
                         kagitlar(n).BringToFront()
-                        kagitlar(n).Top = usteduse : kagitlar(n).Left = asil
+                        kagitlar(n).Top = karty : kagitlar(n).Left = kartx
                         kagit(n).nerde = 5 : kagit(n).ciktimi = True
                         oynamadim = False
                         Exit Sub
@@ -263,7 +263,7 @@ Partial Friend Class Form1
     ''' trick away.
     ''' </summary>
     Sub elver(ByVal karsi As Byte)
-        Dim usteduse As Single
+        Dim karty As Single
         Dim kupa, maca, karo, sinek As Boolean
         Dim i As Integer
 
@@ -277,15 +277,15 @@ Partial Friend Class Form1
             'sadece kizinci mendil çıkana kadar el yoktur
         Next
         System.Windows.Forms.Application.DoEvents()
-        Dim asil As Single
+        Dim kartx As Single
         If sirakimde = 2 Then
-            asil = 400 : usteduse = 196.666
+            kartx = 400 : karty = 196.666
         ElseIf sirakimde = 3 Then
-            asil = 356.666 : usteduse = 163.333
+            kartx = 356.666 : karty = 163.333
         ElseIf sirakimde = 4 Then
-            asil = 313.333 : usteduse = 196.666
+            kartx = 313.333 : karty = 196.666
         ElseIf sirakimde = 1 Then
-            asil = 356.666 : usteduse = 213.333
+            kartx = 356.666 : karty = 213.333
         End If
 
         oynamadim = True
@@ -343,7 +343,7 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
                             kagitlaryan(i).Visible = False
                             kagitlar(i).Visible = True
                             kagitlar(i).BringToFront()
-                            kagitlar(i).Top = usteduse : kagitlar(i).Left = asil
+                            kagitlar(i).Top = karty : kagitlar(i).Left = kartx
                             kagit(i).nerde = 5 : kagit(i).ciktimi = True
                             oynamadim = False
                             Exit Sub
@@ -371,19 +371,19 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
     ''' top card held by neither of us. We lead a lower card of that suit.
     ''' </summary>
     Sub elverortak(ByVal karsi As Byte)
-        Dim usteduse As Single
+        Dim karty As Single
         Dim kupa, maca, karo, sinek As Boolean
         Dim i As Integer
         System.Windows.Forms.Application.DoEvents()
-        Dim asil As Single
+        Dim kartx As Single
         If sirakimde = 2 Then
-            asil = 400 : usteduse = 196.666
+            kartx = 400 : karty = 196.666
         ElseIf sirakimde = 3 Then
-            asil = 356.666 : usteduse = 163.333
+            kartx = 356.666 : karty = 163.333
         ElseIf sirakimde = 4 Then
-            asil = 313.333 : usteduse = 196.666
+            kartx = 313.333 : karty = 196.666
         ElseIf sirakimde = 1 Then
-            asil = 356.666 : usteduse = 213.333
+            kartx = 356.666 : karty = 213.333
         End If
 
         Dim pd, ped, ctd, cted As Byte
@@ -437,7 +437,7 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
                             kagitlaryan(i).Visible = False
                             kagitlar(i).Visible = True
                             kagitlar(i).BringToFront()
-                            kagitlar(i).Top = usteduse : kagitlar(i).Left = asil
+                            kagitlar(i).Top = karty : kagitlar(i).Left = kartx
                             kagit(i).nerde = 5 : kagit(i).ciktimi = True
                             oynamadim = False
                             Exit Sub 'bulursa çıkıyor
@@ -454,7 +454,7 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
     ''' cards are unplayed. The counts of other cards include our own.
     ''' </summary>
     Sub tektas(ByVal karsi As Byte)
-        Dim asil, usteduse As Single
+        Dim kartx, karty As Single
         Dim i As Integer
         Dim n, p, risk, sontas As Byte
         Dim kupacs, maca0, karo0, sinek0, kupa0, macacs, karocs, sineksiz As Byte
@@ -462,13 +462,13 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
         risk = 0 : sontas = 0 : p = 0 : n = 0
         System.Windows.Forms.Application.DoEvents()
         If sirakimde = 2 Then
-            asil = 400 : usteduse = 196.666
+            kartx = 400 : karty = 196.666
         ElseIf sirakimde = 3 Then
-            asil = 356.666 : usteduse = 163.333
+            kartx = 356.666 : karty = 163.333
         ElseIf sirakimde = 4 Then
-            asil = 313.333 : usteduse = 196.666
+            kartx = 313.333 : karty = 196.666
         ElseIf sirakimde = 1 Then
-            asil = 356.666 : usteduse = 213.333
+            kartx = 356.666 : karty = 213.333
         End If
 
         oynamadim = True
@@ -507,7 +507,7 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
             kagitlaryan(sontas).Visible = False
             kagitlar(sontas).Visible = True
             kagitlar(sontas).BringToFront()
-            kagitlar(sontas).Top = usteduse : kagitlar(sontas).Left = asil
+            kagitlar(sontas).Top = karty : kagitlar(sontas).Left = kartx
             kagit(sontas).nerde = 5 : kagit(sontas).ciktimi = True
             oynamadim = False
             Exit Sub
@@ -522,7 +522,7 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
                     kagitlaryan(i).Visible = False
                     kagitlar(i).Visible = True
                     kagitlar(i).BringToFront()
-                    kagitlar(i).Top = usteduse : kagitlar(i).Left = asil
+                    kagitlar(i).Top = karty : kagitlar(i).Left = kartx
                     kagit(i).nerde = 5 : kagit(i).ciktimi = True
                     oynamadim = False
                     Exit Sub

@@ -73,21 +73,21 @@ Partial Friend Class Form1
     End Sub
     Sub cak()
 
-        Dim yer As Single
-        Dim sol As Single
+        Dim karty As Single
+        Dim kartx As Single
         ' Sets the table position for each seat's card; any other sirakimde leaves both at 0.
         If sirakimde = 2 Then
-            sol = 400
-            yer = 196.666
+            kartx = 400
+            karty = 196.666
         ElseIf sirakimde = 3 Then
-            sol = 356.666
-            yer = 163.333
+            kartx = 356.666
+            karty = 163.333
         ElseIf sirakimde = 4 Then
-            sol = 313.333
-            yer = 196.666
+            kartx = 313.333
+            karty = 196.666
         ElseIf sirakimde = 1 Then
-            sol = 356.666
-            yer = 213.333
+            kartx = 356.666
+            karty = 213.333
         End If
         Dim gitsin As Integer
         ' Each trump in hand resets gitsin to 1 and raises it to 5 only if that trump beats
@@ -113,8 +113,8 @@ Partial Friend Class Form1
                         kagitlaryan(kagits).Visible = False
                         kagitlar(kagits).Visible = True
                         kagitlar(kagits).BringToFront()
-                        kagitlar(kagits).Top = CInt(yer)
-                        kagitlar(kagits).Left = CInt(sol)
+                        kagitlar(kagits).Top = karty
+                        kagitlar(kagits).Left = kartx
 
                         ' Setting nerde to 5 moves the card onto the table, and ciktimi makes
                         ' elikimaldi hide it once the trick is credited.
@@ -140,8 +140,8 @@ Partial Friend Class Form1
                     kagitlaryan(kagits).Visible = False
                     kagitlar(kagits).Visible = True
                     kagitlar(kagits).BringToFront()
-                    kagitlar(kagits).Top = CInt(yer)
-                    kagitlar(kagits).Left = CInt(sol)
+                    kagitlar(kagits).Top = karty
+                    kagitlar(kagits).Left = kartx
 
                     kagit(kagits).nerde = 5
                     kagit(kagits).ciktimi = True
@@ -165,8 +165,8 @@ Partial Friend Class Form1
                     kagitlar(kagits + kgt).Visible = True
                     kagitlar(kagits + kgt).BringToFront()
 
-                    kagitlar(kagits + kgt).Top = CInt(yer)
-                    kagitlar(kagits + kgt).Left = CInt(sol)
+                    kagitlar(kagits + kgt).Top = karty
+                    kagitlar(kagits + kgt).Left = kartx
                     kagit(kagits + kgt).nerde = 5
                     kagit(kagits + kgt).ciktimi = True
                     oyuncu(sirakimde).cakar(oacins) = False

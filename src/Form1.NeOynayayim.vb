@@ -11,7 +11,7 @@ Partial Friend Class Form1
         Dim ter, yat, satir, satirt As Integer
         Dim i, i2, i3, i4, ii, ii2, ii3, ii4, enkucuk, aktarilan As Byte
         Dim yelpaze, yelpazet As Byte
-        Dim ff, gg As Single
+        Dim kartx, karty As Single
         ii = 0
         ii3 = 0
         ii2 = 0
@@ -26,19 +26,19 @@ Partial Friend Class Form1
         yelpaze = 0
         satir = 0
         Application.DoEvents()
-        ' Table spot for the led card, by seat. A seat outside 1 to 4 leaves ff and gg at 0.
+        ' Table spot for the led card, by seat. A seat outside 1 to 4 leaves kartx and karty at 0.
         If sirakimde = 2 Then
-            ff = 400
-            gg = 196.666
+            kartx = 400
+            karty = 196.666
         ElseIf sirakimde = 3 Then
-            ff = 356.666
-            gg = 163.333
+            kartx = 356.666
+            karty = 163.333
         ElseIf sirakimde = 4 Then
-            ff = 313.333
-            gg = 196.666
+            kartx = 313.333
+            karty = 196.666
         ElseIf sirakimde = 1 Then
-            ff = 356.666
-            gg = 213.333
+            kartx = 356.666
+            karty = 213.333
         End If
         oynamadim = True
         For yat = 2 To 53
@@ -85,8 +85,8 @@ Partial Friend Class Form1
             kagitlaryan(aktarilan).Visible = False
             kagitlar(aktarilan).Visible = True
             kagitlar(aktarilan).BringToFront()
-            kagitlar(aktarilan).Top = gg
-            kagitlar(aktarilan).Left = ff
+            kagitlar(aktarilan).Top = karty
+            kagitlar(aktarilan).Left = kartx
             kagit(aktarilan).nerde = 5
             kagit(aktarilan).ciktimi = True
             oynamadim = False
@@ -102,8 +102,8 @@ Partial Friend Class Form1
                     kagitlaryan(satirt).Visible = False
                     kagitlar(satirt).Visible = True
                     kagitlar(satirt).BringToFront()
-                    kagitlar(satirt).Top = gg
-                    kagitlar(satirt).Left = ff
+                    kagitlar(satirt).Top = karty
+                    kagitlar(satirt).Left = kartx
                     kagit(satirt).nerde = 5
                     kagit(satirt).ciktimi = True
                     oynamadim = False
@@ -118,7 +118,7 @@ Partial Friend Class Form1
     ''' </summary>
     Sub cakortak(ByVal ortagim As Byte)
         Dim aktarilan As Integer
-        Dim ff, gg As Single
+        Dim kartx, karty As Single
         Dim i, i2, i3, i4, ii, ii2, ii3, ii4, enkucuk As Byte
         i = 0
         i2 = 0
@@ -132,17 +132,17 @@ Partial Friend Class Form1
         aktarilan = 0
         Application.DoEvents()
         If sirakimde = 2 Then
-            ff = 400
-            gg = 196.666
+            kartx = 400
+            karty = 196.666
         ElseIf sirakimde = 3 Then
-            ff = 356.666
-            gg = 163.333
+            kartx = 356.666
+            karty = 163.333
         ElseIf sirakimde = 4 Then
-            ff = 313.333
-            gg = 196.666
+            kartx = 313.333
+            karty = 196.666
         ElseIf sirakimde = 1 Then
-            ff = 356.666
-            gg = 213.333
+            kartx = 356.666
+            karty = 213.333
         End If
         oynamadim = True
         For aktarilan = 2 To 53
@@ -169,8 +169,8 @@ Partial Friend Class Form1
                 kagitlaryan(aktarilan).Visible = False
                 kagitlar(aktarilan).Visible = True
                 kagitlar(aktarilan).BringToFront()
-                kagitlar(aktarilan).Top = gg
-                kagitlar(aktarilan).Left = ff
+                kagitlar(aktarilan).Top = karty
+                kagitlar(aktarilan).Left = kartx
                 kagit(aktarilan).nerde = 5
                 kagit(aktarilan).ciktimi = True
                 oynamadim = False
@@ -192,7 +192,7 @@ Partial Friend Class Form1
         Dim durumm As Boolean = False
         Dim bayrak As Boolean = False
         Dim aktarilacakkart, uzunluk As Byte
-        Dim ff, gg As Single
+        Dim kartx, karty As Single
         en = 0
         en2 = 0
         en3 = 0
@@ -201,17 +201,17 @@ Partial Friend Class Form1
         uzunluk = 0
         Application.DoEvents()
         If sirakimde = 2 Then
-            ff = 400
-            gg = 196.666
+            kartx = 400
+            karty = 196.666
         ElseIf sirakimde = 3 Then
-            ff = 356.666
-            gg = 163.333
+            kartx = 356.666
+            karty = 163.333
         ElseIf sirakimde = 4 Then
-            ff = 313.333
-            gg = 196.666
+            kartx = 313.333
+            karty = 196.666
         ElseIf sirakimde = 1 Then
-            ff = 356.666
-            gg = 213.333
+            kartx = 356.666
+            karty = 213.333
         End If
         oynamadim = True
         ' The scan stops at the first unplayed card from the top. When the cards one and two below
@@ -256,8 +256,8 @@ Tekrar:
                         kagitlaryan(ij).Visible = False
                         kagitlar(ij).Visible = True
                         kagitlar(ij).BringToFront()
-                        kagitlar(ij).Top = gg
-                        kagitlar(ij).Left = ff
+                        kagitlar(ij).Top = karty
+                        kagitlar(ij).Left = kartx
                         kagit(ij).nerde = 5
                         kagit(ij).ciktimi = True
                         oynamadim = False
@@ -285,8 +285,8 @@ Tekrar:
         Dim ii2 As Byte
         Dim ij, aktarilan As Object
         Dim ik As Byte
-        Dim satir As Single
-        Dim yelpaze As Single
+        Dim karty As Single
+        Dim kartx As Single
         Dim yenajan As Object
         Dim yeniajan As Byte
         Dim yesajan As Integer
@@ -302,17 +302,17 @@ Tekrar:
         yeniajan = 0
         Application.DoEvents()
         If sirakimde = 2 Then
-            yelpaze = 400
-            satir = 196.666
+            kartx = 400
+            karty = 196.666
         ElseIf sirakimde = 3 Then
-            yelpaze = 356.666
-            satir = 163.333
+            kartx = 356.666
+            karty = 163.333
         ElseIf sirakimde = 4 Then
-            yelpaze = 313.333
-            satir = 196.666
+            kartx = 313.333
+            karty = 196.666
         ElseIf sirakimde = 1 Then
-            yelpaze = 356.666
-            satir = 213.333
+            kartx = 356.666
+            karty = 213.333
         End If
         senajan = kozuncinsi * 13 + 1
         ' yesajan is the partner only when this player is elialan or eliniacan. Otherwise it stays
@@ -399,8 +399,8 @@ Tekrar:
                 kagitlaryan(tepe).Visible = False
                 kagitlar(tepe).Visible = True
                 kagitlar(tepe).BringToFront()
-                kagitlar(tepe).Top = satir
-                kagitlar(tepe).Left = yelpaze
+                kagitlar(tepe).Top = karty
+                kagitlar(tepe).Left = kartx
                 kagit(tepe).nerde = 5
                 kagit(tepe).ciktimi = True
                 Call kartsirala() : Delay(Slider1.Value) : Return tepe
@@ -418,8 +418,8 @@ Tekrar:
                     kagitlaryan(ei + oso).Visible = False
                     kagitlar(ei + oso).Visible = True
                     kagitlar(ei + oso).BringToFront()
-                    kagitlar(ei + oso).Top = satir
-                    kagitlar(ei + oso).Left = yelpaze
+                    kagitlar(ei + oso).Top = karty
+                    kagitlar(ei + oso).Left = kartx
                     kagit(ei + oso).nerde = 5
                     kagit(ei + oso).ciktimi = True
                     Call kartsirala() : Delay(Slider1.Value) : Return ei
@@ -440,8 +440,8 @@ Tekrar:
                 kagitlaryan(ashgd).Visible = False
                 kagitlar(ashgd).Visible = True
                 kagitlar(ashgd).BringToFront()
-                kagitlar(ashgd).Top = satir
-                kagitlar(ashgd).Left = yelpaze
+                kagitlar(ashgd).Top = karty
+                kagitlar(ashgd).Left = kartx
                 kagit(ashgd).nerde = 5
                 kagit(ashgd).ciktimi = True
                 Call kartsirala() : Delay(Slider1.Value) : Return ashgd

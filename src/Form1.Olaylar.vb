@@ -52,8 +52,8 @@ Partial Friend Class Form1
         ' and kagitlar, which the scans below cover from 2 to 53.
         Dim hangikart() As String = sender.Name.Split(New Char() {"_"})
         Dim sonrakiyaz As Object = 0
-        Dim gidecekx As Single
-        Dim gidecekyazil As Single
+        Dim kartx As Single
+        Dim karty As Single
         Dim i As Object
         Dim kacdegerli As Object
         Dim sonyazilacak As Object
@@ -61,7 +61,7 @@ Partial Friend Class Form1
         ' Seat 1 plays only on its own turn and only with cards whose nerde is 1; elialan 3 blocks
         ' this path.
         If elialan <> 3 And sirakimde = 1 Then
-            gidecekx = 356.666! : gidecekyazil = 213.333!
+            kartx = 356.666! : karty = 213.333!
             If kagit(hangikart(2)).nerde = 1 Then
                 kacdegerli = 0
                 sonyazilacak = 5
@@ -102,8 +102,8 @@ Partial Friend Class Form1
                                 oadeger = kagit(hangikart(2)).deger
                                 oacins = kagit(hangikart(2)).cins
                                 kagitlar(hangikart(2)).BringToFront()
-                                kagitlar(hangikart(2)).Left = gidecekx
-                                kagitlar(hangikart(2)).Top = gidecekyazil
+                                kagitlar(hangikart(2)).Left = kartx
+                                kagitlar(hangikart(2)).Top = karty
                                 kagit(hangikart(2)).ciktimi = 1
                                 ortayaatilankagit = hangikart(2)
                                 kagit(hangikart(2)).nerde = 5
@@ -116,8 +116,8 @@ Partial Friend Class Form1
                         If sirakimde = 1 Then
                             If kagit(hangikart(2)).nerde = 1 Then
                                 kagitlar(hangikart(2)).BringToFront()
-                                kagitlar(hangikart(2)).Left = gidecekx
-                                kagitlar(hangikart(2)).Top = gidecekyazil
+                                kagitlar(hangikart(2)).Left = kartx
+                                kagitlar(hangikart(2)).Top = karty
                                 kagit(hangikart(2)).ciktimi = 1
                                 kagit(hangikart(2)).nerde = 5
                                 herkezatti = herkezatti + 1
@@ -128,8 +128,8 @@ Partial Friend Class Form1
                         If sirakimde = 1 Then
                             If kagit(hangikart(2)).nerde = 1 Then
                                 kagitlar(hangikart(2)).BringToFront()
-                                kagitlar(hangikart(2)).Left = gidecekx
-                                kagitlar(hangikart(2)).Top = gidecekyazil
+                                kagitlar(hangikart(2)).Left = kartx
+                                kagitlar(hangikart(2)).Top = karty
                                 kagit(hangikart(2)).ciktimi = 1
                                 kagit(hangikart(2)).nerde = 5
                                 herkezatti = herkezatti + 1
@@ -143,8 +143,8 @@ Partial Friend Class Form1
                                 geciciel = 1
                                 cakankozundegeri = kagit(hangikart(2)).deger
                                 kagitlar(hangikart(2)).BringToFront()
-                                kagitlar(hangikart(2)).Left = gidecekx
-                                kagitlar(hangikart(2)).Top = gidecekyazil
+                                kagitlar(hangikart(2)).Left = kartx
+                                kagitlar(hangikart(2)).Top = karty
                                 kagit(hangikart(2)).ciktimi = 1
                                 kagit(hangikart(2)).nerde = 5
                                 herkezatti = herkezatti + 1
@@ -165,8 +165,8 @@ Partial Friend Class Form1
                                 ortayaatilankagit = hangikart(2)
                             End If
                             kagitlar(hangikart(2)).BringToFront()
-                            kagitlar(hangikart(2)).Left = gidecekx
-                            kagitlar(hangikart(2)).Top = gidecekyazil
+                            kagitlar(hangikart(2)).Left = kartx
+                            kagitlar(hangikart(2)).Top = karty
                             kagit(hangikart(2)).ciktimi = 1
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
@@ -207,7 +207,7 @@ Partial Friend Class Form1
         ' When elialan is 1, clicks also play seat 3's cards (nerde 3) on seat 3's turn under the
         ' same rules; cakar is not updated for seat 3.
         If elialan = 1 And sirakimde = 3 Then
-            gidecekx = 356.666! : gidecekyazil = 163.333!
+            kartx = 356.666! : karty = 163.333!
             kacdegerli = 0
             sonyazilacak = 5
             For i = 2 To 53
@@ -233,8 +233,8 @@ Partial Friend Class Form1
                             oadeger = kagit(hangikart(2)).deger
                             oacins = kagit(hangikart(2)).cins
                             kagitlar(hangikart(2)).BringToFront()
-                            kagitlar(hangikart(2)).Top = gidecekyazil
-                            kagitlar(hangikart(2)).Left = gidecekx
+                            kagitlar(hangikart(2)).Top = karty
+                            kagitlar(hangikart(2)).Left = kartx
                             kagit(hangikart(2)).ciktimi = 1
                             ortayaatilankagit = hangikart(2)
                             kagit(hangikart(2)).nerde = 5
@@ -248,8 +248,8 @@ Partial Friend Class Form1
                     If sirakimde = 3 Then
                         If kagit(hangikart(2)).nerde = 3 Then
                             kagitlar(hangikart(2)).BringToFront()
-                            kagitlar(hangikart(2)).Top = gidecekyazil
-                            kagitlar(hangikart(2)).Left = gidecekx
+                            kagitlar(hangikart(2)).Top = karty
+                            kagitlar(hangikart(2)).Left = kartx
                             kagit(hangikart(2)).ciktimi = 1
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
@@ -261,8 +261,8 @@ Partial Friend Class Form1
                     If sirakimde = 3 Then
                         If kagit(hangikart(2)).nerde = 3 Then
                             kagitlar(hangikart(2)).BringToFront()
-                            kagitlar(hangikart(2)).Top = gidecekyazil
-                            kagitlar(hangikart(2)).Left = gidecekx
+                            kagitlar(hangikart(2)).Top = karty
+                            kagitlar(hangikart(2)).Left = kartx
                             kagit(hangikart(2)).ciktimi = 1
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
@@ -277,8 +277,8 @@ Partial Friend Class Form1
                             geciciel = 3
                             cakankozundegeri = kagit(hangikart(2)).deger
                             kagitlar(hangikart(2)).BringToFront()
-                            kagitlar(hangikart(2)).Top = gidecekyazil
-                            kagitlar(hangikart(2)).Left = gidecekx
+                            kagitlar(hangikart(2)).Top = karty
+                            kagitlar(hangikart(2)).Left = kartx
                             kagit(hangikart(2)).ciktimi = 1
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
@@ -295,8 +295,8 @@ Partial Friend Class Form1
                             ortayaatilankagit = hangikart(2)
                         End If
                         kagitlar(hangikart(2)).BringToFront()
-                        kagitlar(hangikart(2)).Top = gidecekyazil
-                        kagitlar(hangikart(2)).Left = gidecekx
+                        kagitlar(hangikart(2)).Top = karty
+                        kagitlar(hangikart(2)).Left = kartx
                         kagit(hangikart(2)).ciktimi = 1
                         kagit(hangikart(2)).nerde = 5
                         herkezatti = herkezatti + 1
