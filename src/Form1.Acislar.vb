@@ -457,8 +457,8 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
         Dim kartx, karty As Single
         Dim i As Integer
         Dim n, p, risk, sontas As Byte
-        Dim kupacs, maca0, karo0, sinek0, kupa0, macacs, karocs, sineksiz As Byte
-        maca0 = 0 : karo0 = 0 : sinek0 = 0 : kupa0 = 0 : macacs = 0 : karocs = 0 : sineksiz = 0 : kupacs = 0
+        Dim kupacs, maca0, karo0, sinek0, kupa0, macacs, karocs, sinekcs As Byte
+        maca0 = 0 : karo0 = 0 : sinek0 = 0 : kupa0 = 0 : macacs = 0 : karocs = 0 : sinekcs = 0 : kupacs = 0
         risk = 0 : sontas = 0 : p = 0 : n = 0
         System.Windows.Forms.Application.DoEvents()
         If sirakimde = 2 Then
@@ -482,13 +482,13 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
             If kozuncinsi <> 3 And kagit(i).ciktimi = False And kagit(i).cins = 3 And kagit(i).nerde <> karsi Then maca0 = maca0 + 1
             If kozuncinsi <> 3 And kagit(i).nerde = karsi And kagit(i).cins = 3 Then macacs = macacs + 1
             If kozuncinsi <> 4 And kagit(i).ciktimi = False And kagit(i).cins = 4 And kagit(i).nerde <> karsi Then sinek0 = sinek0 + 1
-            If kozuncinsi <> 4 And kagit(i).nerde = karsi And kagit(i).cins = 4 Then sineksiz = sineksiz + 1
+            If kozuncinsi <> 4 And kagit(i).nerde = karsi And kagit(i).cins = 4 Then sinekcs = sinekcs + 1
         Next
         ' A later suit overrides an earlier one, so suit 4 wins when several match.
         If kupacs = 1 And kupa0 > 5 Then risk = 1
         If karocs = 1 And karo0 > 5 Then risk = 2
         If macacs = 1 And maca0 > 5 Then risk = 3
-        If sineksiz = 1 And sinek0 > 5 Then risk = 4
+        If sinekcs = 1 And sinek0 > 5 Then risk = 4
 
         For i = risk * 13 + 1 To risk * 13 - 11 Step -1
             If kagit(i).ciktimi = False Then sontas = i : Exit For

@@ -277,7 +277,7 @@ Tekrar:
     ''' <summary>
     ''' Tries lead strategies in a fixed order. The first step to leave oynamadim False has played,
     ''' and then the hand is resorted and the slider delay runs. Returns elialan after a strategy
-    ''' step, tepe or ashgd from those fallbacks, and ei, the loop value rather than the card index,
+    ''' step, tepe or rastgelekart from those fallbacks, and ei, the loop value rather than the card index,
     ''' from the low-card fallback.
     ''' </summary>
     Function neoynayayim()
@@ -288,10 +288,10 @@ Tekrar:
         Dim karty As Single
         Dim kartx As Single
         Dim yenajan As Object
-        Dim yeniajan As Byte
-        Dim yesajan As Integer
+        Dim kartno As Byte
+        Dim sirakarsi As Integer
         Dim senajan As Byte
-        Dim ei, tepe, oso, ashgd, oyuncugandermemigerekenkart As Object
+        Dim ei, tepe, oso, rastgelekart, oyuncugandermemigerekenkart As Object
         Dim i, i2, i3, i4 As Byte
         aktarilan = 0
         i = 0
@@ -299,7 +299,7 @@ Tekrar:
         i3 = 0
         i4 = 0
         ii2 = 0
-        yeniajan = 0
+        kartno = 0
         Application.DoEvents()
         If sirakimde = 2 Then
             kartx = 400
@@ -315,23 +315,23 @@ Tekrar:
             karty = 213.333
         End If
         senajan = kozuncinsi * 13 + 1
-        ' yesajan is the partner only when this player is elialan or eliniacan. Otherwise it stays
+        ' sirakarsi is the partner only when this player is elialan or eliniacan. Otherwise it stays
         ' 0 and the counts below treat every other player as outside.
         If elialan = sirakimde Then
-            yesajan = eliniacan
+            sirakarsi = eliniacan
         ElseIf eliniacan = sirakimde Then
-            yesajan = elialan
+            sirakarsi = elialan
         End If
         ' ii2 is the seat across the table: 1 with 3, and 2 with 4.
         If sirakimde = 1 Then ii2 = 3
         If sirakimde = 2 Then ii2 = 4
         If sirakimde = 3 Then ii2 = 1
         If sirakimde = 4 Then ii2 = 2
-        For yeniajan = 2 To 53
+        For kartno = 2 To 53
             ' i counts unplayed trumps outside this player's side, and i2 counts trumps held by
-            ' yesajan.
-            If kagit(yeniajan).koz = True And kagit(yeniajan).ciktimi = False And kagit(yeniajan).nerde <> sirakimde And kagit(yeniajan).nerde <> yesajan Then i = i + 1
-            If kagit(yeniajan).koz = True And kagit(yeniajan).nerde = yesajan Then i2 = i2 + 1
+            ' sirakarsi.
+            If kagit(kartno).koz = True And kagit(kartno).ciktimi = False And kagit(kartno).nerde <> sirakimde And kagit(kartno).nerde <> sirakarsi Then i = i + 1
+            If kagit(kartno).koz = True And kagit(kartno).nerde = sirakarsi Then i2 = i2 + 1
         Next
         ' With no trumps outside the side, the other players' cakar flags are cleared, so cakortak
         ' is not tried on them.
@@ -347,7 +347,7 @@ Tekrar:
         End If
         yukselt = True
         If (elialan = sirakimde Or eliniacan = sirakimde) And i2 > 0 Then
-            caktir(yesajan)
+            caktir(sirakarsi)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
         ' Only a player who is neither elialan nor eliniacan tries cakortak on the seat across.
@@ -358,35 +358,35 @@ Tekrar:
             End If
         End If
         If (elialan = sirakimde Or eliniacan = sirakimde) And i > 0 Then
-            Call kozcek(yesajan, i)
+            Call kozcek(sirakarsi, i)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
         If elialan = sirakimde Or eliniacan = sirakimde Then
-            Call tektas(yesajan)
+            Call tektas(sirakarsi)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
         If elialan = sirakimde Or eliniacan = sirakimde Then
-            Call tektasbende(yesajan)
+            Call tektasbende(sirakarsi)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
         If elialan = sirakimde Or eliniacan = sirakimde Then
-            Call ortakkontrol(yesajan)
+            Call ortakkontrol(sirakarsi)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
         If kacoldu >= 3 Then
-            Call elkontrol(yesajan)
+            Call elkontrol(sirakarsi)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
-        Call elver(yesajan)
+        Call elver(sirakarsi)
         If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         If elialan = sirakimde Or eliniacan = sirakimde Then
-            Call elverortak(yesajan)
+            Call elverortak(sirakarsi)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
         ' acanidurt runs only when eliniacan sits right after this player, with seat 4 wrapping to
         ' 1.
         If eliniacan = sirakimde + 1 Or (sirakimde = 4 And eliniacan = 1) Then
-            Call acanidurt(yesajan)
+            Call acanidurt(sirakarsi)
             If oynamadim = False Then Call kartsirala() : Delay(Slider1.Value) : Return elialan
         End If
         ' Fallback: lead a held non-trump top card at 14, 27, 40 or 53.
@@ -431,20 +431,20 @@ Tekrar:
         ' pass.
         Do
             Randomize()
-            ashgd = Int(Rnd() * 54)
-            If kagit(ashgd).nerde = sirakimde And ashgd <> 1 And ashgd <> 0 Then
-                ortayaatilankagit = ashgd
-                oadeger = kagit(ashgd).deger
-                oacins = kagit(ashgd).cins
+            rastgelekart = Int(Rnd() * 54)
+            If kagit(rastgelekart).nerde = sirakimde And rastgelekart <> 1 And rastgelekart <> 0 Then
+                ortayaatilankagit = rastgelekart
+                oadeger = kagit(rastgelekart).deger
+                oacins = kagit(rastgelekart).cins
                 geciciel = sirakimde
-                kagitlaryan(ashgd).Visible = False
-                kagitlar(ashgd).Visible = True
-                kagitlar(ashgd).BringToFront()
-                kagitlar(ashgd).Top = karty
-                kagitlar(ashgd).Left = kartx
-                kagit(ashgd).nerde = 5
-                kagit(ashgd).ciktimi = True
-                Call kartsirala() : Delay(Slider1.Value) : Return ashgd
+                kagitlaryan(rastgelekart).Visible = False
+                kagitlar(rastgelekart).Visible = True
+                kagitlar(rastgelekart).BringToFront()
+                kagitlar(rastgelekart).Top = karty
+                kagitlar(rastgelekart).Left = kartx
+                kagit(rastgelekart).nerde = 5
+                kagit(rastgelekart).ciktimi = True
+                Call kartsirala() : Delay(Slider1.Value) : Return rastgelekart
             End If
         Loop
     End Function
