@@ -37,10 +37,6 @@ Partial Friend Class Form1
         sinek = False
         kupa = False
 
-        Dim teybir As Byte
-
-        teybir = kozuncinsi * 13 + 1
-
         oynamadim = True
 
         For i = 2 To 53
@@ -79,7 +75,6 @@ Partial Friend Class Form1
     Sub ortakkontrol(ByVal karsi As Byte)
 
         Dim karty, kartx As Single
-        Dim kupa, maca, karo, sinek As Boolean
 
         Dim kek, kak, kok, kuk As Byte
         Dim i, n As Integer
@@ -101,10 +96,6 @@ Partial Friend Class Form1
 
         oynamadim = True
 
-        maca = False
-        karo = False
-        sinek = False
-        kupa = False
 
         ' Top-down scans stop at the first unplayed card, so the index kept is that suit's highest
         ' unplayed card. Played cards above it have nerde 5 and never match. At i = 2 this reads
@@ -176,7 +167,6 @@ Partial Friend Class Form1
     ''' </summary>
     Sub elkontrol(ByVal karsi As Byte)
         Dim kartx, karty As Single
-        Dim kupa, maca, karo, sinek As Boolean
         Dim kek, kak, kok, kuk As Byte
         Dim i, n As Integer
         kek = 0 : kak = 0 : kok = 0 : kuk = 0
@@ -193,10 +183,6 @@ Partial Friend Class Form1
 
         oynamadim = True
 
-        maca = False
-        karo = False
-        sinek = False
-        kupa = False
 
         Dim t As Byte
         t = 0
@@ -264,7 +250,6 @@ Partial Friend Class Form1
     ''' </summary>
     Sub elver(ByVal karsi As Byte)
         Dim karty As Single
-        Dim kupa, maca, karo, sinek As Boolean
         Dim i As Integer
 
         Dim pd, ped, ctd, cted, p As Byte
@@ -290,10 +275,6 @@ Partial Friend Class Form1
 
         oynamadim = True
 
-        maca = False
-        karo = False
-        sinek = False
-        kupa = False
 
         For i = 14 To 2 Step -1
             ' Each slot becomes our card of that suit one or two indices below the top unplayed
@@ -372,7 +353,6 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
     ''' </summary>
     Sub elverortak(ByVal karsi As Byte)
         Dim karty As Single
-        Dim kupa, maca, karo, sinek As Boolean
         Dim i As Integer
         System.Windows.Forms.Application.DoEvents()
         Dim kartx As Single
@@ -391,10 +371,6 @@ Kisa:           For sayac = 1 To 3 + bir * 2 + iki
 
         oynamadim = True
 
-        maca = False
-        karo = False
-        sinek = False
-        kupa = False
 
         For i = 14 To 2 Step -1
             ' Card i is not tested for ciktimi here. A played card (nerde 5) sitting just above a

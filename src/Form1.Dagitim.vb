@@ -88,7 +88,7 @@ Partial Friend Class Form1
             kagit(i).koz = False
             kagit(i).ciktimi = False
         Next i
-        Dim v1, v2, v3, v4, v5, v6, v7, v8 As Integer
+        Dim v1, v2, v3, v4, v5, v6, v7 As Integer
         v1 = 0
         v2 = 0
         v3 = 13
@@ -186,15 +186,12 @@ Partial Friend Class Form1
     ''' once.
     ''' </summary>
     Public Sub dusun(ByVal gelenveri As Byte)
-        Dim uzun0, uzun1, kacis, kac0, kac1, kac2, kac3 As Integer
         Dim iskontalar As Single
-        Dim kiz, as1, j, i, omb, as2, as3, as4, as5 As Byte
-        Dim aorij As String
-        Dim aort, aort1, aort2, aort3, aort4, said, omb1, omb2 As Single
-        Dim omb3, omb4, omb5 As Byte
+        Dim as1, j, i, as2 As Byte
+        Dim aort, aort1, aort2, aort3, omb1, omb2 As Single
         Dim eldekilerin0, eldekilerin1, eldekilerin2, eldekilerin3, t0, t1, t2, t3 As Byte
         Dim t0as, t1as, t2as, t3as As Byte
-        Dim as5as, birlik, bekleme As Single
+        Dim bekleme As Single
         bekleme = 1.5
 
         For j = gelenveri To gelenveri
@@ -204,8 +201,6 @@ Partial Friend Class Form1
             eldekilerin3 = 0
             as1 = 0
             as2 = 0
-            as3 = 0
-            as4 = 0
             t0 = 0
             t1 = 0
             t2 = 0
@@ -214,8 +209,6 @@ Partial Friend Class Form1
             t1as = 0
             t2as = 0
             t3as = 0
-            as5as = 0
-            birlik = 0
             For i = 2 To 53
                 If kagit(i).nerde = j Then
                     Select Case kagit(i).cins
@@ -252,7 +245,6 @@ Partial Friend Class Form1
             aort2 = (eldekilerin2 * 0.96) / (Math.Max(t2, 1) * 7.69) + (t2 * 8 * 0.7) + t2as * 8 * 0.3
             aort3 = (eldekilerin3 * 0.96) / (Math.Max(t3, 1) * 7.69) + (t3 * 8 * 0.7) + t3as * 8 * 0.3
             If aort >= aort1 And aort >= aort2 And aort >= aort3 Then
-                aorij = "karo"
                 oyuncu(j).kozu = 1
                 ' omb1 is the mean honour points of the three side suits. omb2 grows with the
                 ' trump rank total and falls for short trump. For example, 45 / 13 + 3.25 - 13 / 5
@@ -260,17 +252,14 @@ Partial Friend Class Form1
                 omb1 = (t1as + t2as + t3as) / 3
                 omb2 = eldekilerin0 / 13 + (3.25 - 13 / t0)
             ElseIf aort1 >= aort And aort1 >= aort2 And aort1 >= aort3 Then
-                aorij = "maca"
                 oyuncu(j).kozu = 2
                 omb1 = (t0as + t2as + t3as) / 3
                 omb2 = eldekilerin1 / 13 + (3.25 - 13 / t1)
             ElseIf aort2 >= aort And aort2 >= aort1 And aort2 >= aort3 Then
-                aorij = "kupa"
                 oyuncu(j).kozu = 3
                 omb1 = (t1as + t0as + t3as) / 3
                 omb2 = eldekilerin2 / 13 + (3.25 - 13 / t2)
             ElseIf aort3 >= aort And aort3 >= aort1 And aort3 >= aort2 Then
-                aorij = "sinek"
                 oyuncu(j).kozu = 4
                 omb1 = (t1as + t2as + t0as) / 3
                 omb2 = eldekilerin3 / 13 + (3.25 - 13 / t3)

@@ -187,7 +187,6 @@ Partial Friend Class Form1
         siraylaoyna()
     End Sub
     Sub skor()
-        Dim bla As Object
         Application.DoEvents()
         ' FromOle(0) is black and FromOle(255) is red; all names go back to black before scoring.
         _Label1_0.ForeColor = ColorTranslator.FromOle(0)
@@ -251,8 +250,8 @@ Partial Friend Class Form1
         If elialankacaldi = 13 Then
             ' The message depends on whether seat 1 took the final trick, but the name shown is
             ' the bidder's.
-            If geciciel <> 1 Then bla = MsgBox(oyuncu(elialan).ismi & " King yaptı!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
-            If geciciel = 1 Then bla = MsgBox("Mükemmel oynadın ve king yaptın!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
+            If geciciel <> 1 Then MsgBox(oyuncu(elialan).ismi & " King yaptı!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
+            If geciciel = 1 Then MsgBox("Mükemmel oynadın ve king yaptın!!! Artık oyun devam etmez!", MsgBoxStyle.Exclamation, "BaTTaK 2011")
             king = True
         Else
             Label13.ForeColor = ColorTranslator.FromOle(0)

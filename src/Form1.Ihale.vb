@@ -8,7 +8,6 @@ Partial Class Form1
         ' statement.
         On Error Resume Next
         elialan = 0
-        Dim hata
 
         oyuncu(1).ismi = _Label1_0.Text
         oyuncu(2).ismi = _Label2_0.Text
@@ -18,7 +17,6 @@ Partial Class Form1
         ' passes.
         Dim ben(4), kacapas As Byte, passayisi
         Dim istekli, odakla, fark, diagram, kapat
-        Dim t As Integer = -1
         Dim kazan As Boolean
         ben(1) = 0
         ben(2) = 0
@@ -52,7 +50,7 @@ kazan1:
                     ' Bids over 13 are rejected and the human is asked again.
                     If oyuncu(1).kacalır > 13 Then
                         oyuncu(1).kacalır = 0
-                        hata = MsgBox("13'den fazla el alamazsınız...Lütfen tekrar deneyin", MsgBoxStyle.Critical, "BaTTaK 2011")
+                        MsgBox("13'den fazla el alamazsınız...Lütfen tekrar deneyin", MsgBoxStyle.Critical, "BaTTaK 2011")
                         GoTo kazan1
                     ElseIf oyuncu(1).kacalır > 0 And oyuncu(1).kacalır <= genel And genel > 0 Then
                         Dim cevap1
@@ -87,9 +85,7 @@ kazan1:
                     If oyuncu(istekli).kacalır > genel + 1 And genel <> 0 And istekli <> 1 Then oyuncu(istekli).kacalır = genel + 1
                     If elkimde = 1 And istekli = 4 And oyuncu(istekli).kacalır > genel And genel > 7 And istekli <> 1 Then oyuncu(istekli).kacalır = genel + 1
                     If elkimde = 1 And istekli = 4 And oyuncu(istekli).kacalır > 8 And genel < 8 And istekli <> 1 Then oyuncu(istekli).kacalır = 8
-                    Dim x
-                    x = oyuncu(istekli).ismi & " " & oyuncu(istekli).kacalır & " alırım dedi"
-                    Text1.Text = x & vbNewLine & Text1.Text
+                    Text1.Text = oyuncu(istekli).ismi & " " & oyuncu(istekli).kacalır & " alırım dedi" & vbNewLine & Text1.Text
                     genel = oyuncu(istekli).kacalır
                     elialan = istekli
                     ' passayisi is set once, by the first seat to bid in this hand. Later rounds
@@ -99,9 +95,7 @@ kazan1:
                     sirakimde = istekli
                 Else
                     ben(istekli) = 0
-                    Dim x
-                    x = oyuncu(istekli).ismi & " pas dedi"
-                    Text1.Text = x & vbNewLine & Text1.Text
+                    Text1.Text = oyuncu(istekli).ismi & " pas dedi" & vbNewLine & Text1.Text
                 End If
             End If
         Next
@@ -118,7 +112,7 @@ kazan1:
 kazan2:
                         oyuncu(1).kacalır = InputBox("Lütfen alabileceğiniz el sayısını belirtiniz", "BaTTaK 2011", "")
                         If oyuncu(1).kacalır > 13 Then
-                            hata = MsgBox("13'den fazla el alamazsınız...Lütfen tekrar deneyin", MsgBoxStyle.Critical, "BaTTaK 2011")
+                            MsgBox("13'den fazla el alamazsınız...Lütfen tekrar deneyin", MsgBoxStyle.Critical, "BaTTaK 2011")
                             GoTo kazan2
                         ElseIf oyuncu(1).kacalır > 0 And oyuncu(1).kacalır <= genel And genel > 0 Then
                             Dim cevap2
@@ -145,9 +139,7 @@ kazan2:
                         If oyuncu(istekli).kacalır > genel + 1 And genel <> 0 And istekli <> 1 Then oyuncu(istekli).kacalır = genel + 1
                         If istekli = elkimde - 1 And oyuncu(istekli).kacalır > genel And genel > 7 And istekli <> 1 Then oyuncu(istekli).kacalır = genel + 1
                         If istekli = elkimde - 1 And oyuncu(istekli).kacalır > 8 And genel < 8 And istekli <> 1 Then oyuncu(istekli).kacalır = 8
-                        Dim x
-                        x = oyuncu(istekli).ismi & " " & oyuncu(istekli).kacalır & " alırım dedi"
-                        Text1.Text = x & vbNewLine & Text1.Text
+                        Text1.Text = oyuncu(istekli).ismi & " " & oyuncu(istekli).kacalır & " alırım dedi" & vbNewLine & Text1.Text
                         genel = oyuncu(istekli).kacalır
                         elialan = istekli
                         If passayisi = 0 Then passayisi = istekli
@@ -155,9 +147,7 @@ kazan2:
                         sirakimde = istekli
                     Else
                         ben(istekli) = 0
-                        Dim x
-                        x = oyuncu(istekli).ismi & " pas dedi"
-                        Text1.Text = x & vbNewLine & Text1.Text
+                        Text1.Text = oyuncu(istekli).ismi & " pas dedi" & vbNewLine & Text1.Text
                     End If
                 End If
             Next
@@ -171,7 +161,6 @@ kazan2:
         ' raise drops out.
         If passayisi <> elialan And passayisi <> 1 Then
 oynat:
-            t = genel
             kazan = True
             GoTo basla
         ElseIf passayisi <> elialan And passayisi = 1 Then
@@ -191,7 +180,7 @@ oynat:
             If elialan <> 1 Then
                 kagitlarkoz(koz).Visible = True
             End If
-            If elkimde = 1 Then hata = MsgBox("Eli kimse almadığı için el size kaldı", MsgBoxStyle.Information, "BaTTaK 2011")
+            If elkimde = 1 Then MsgBox("Eli kimse almadığı için el size kaldı", MsgBoxStyle.Information, "BaTTaK 2011")
             GoTo kimyeverecek
         End If
         oyuncu(elialan).kacalır = genel
@@ -245,7 +234,7 @@ kimyeverecek:
             _Label4_2.Text = oyuncu(elialan).kacalır
         End If
         If elialan = 3 Then
-            hata = MsgBox("Eli ortağınız aldı. El sonuna kadar siz oynayamıyacaksınız", MsgBoxStyle.Information, "BaTTaK 2011")
+            MsgBox("Eli ortağınız aldı. El sonuna kadar siz oynayamıyacaksınız", MsgBoxStyle.Information, "BaTTaK 2011")
             If CheckBox2.CheckState = CheckState.Checked Then
                 Dim eh As Integer
                 For diagram = 2 To 53

@@ -8,7 +8,7 @@ Partial Friend Class Form1
     ''' others of it are still unplayed. It leaves oynamadim True when nothing fits.
     ''' </summary>
     Sub tektasbende(ByVal karsi As Byte)
-        Dim ter, yat, satir, satirt As Integer
+        Dim ter, yat, satirt As Integer
         Dim i, i2, i3, i4, ii, ii2, ii3, ii4, enkucuk, aktarilan As Byte
         Dim yelpaze, yelpazet As Byte
         Dim kartx, karty As Single
@@ -24,7 +24,6 @@ Partial Friend Class Form1
         enkucuk = 0
         aktarilan = 0
         yelpaze = 0
-        satir = 0
         Application.DoEvents()
         ' Table spot for the led card, by seat. A seat outside 1 to 4 leaves kartx and karty at 0.
         If sirakimde = 2 Then
@@ -185,12 +184,6 @@ Partial Friend Class Form1
     Sub acanidurt(ByVal karsi As Byte)
         Dim ij, ii As Integer
         Dim en, en2, en3, en4 As Byte
-        Dim aktarilan As Boolean = False
-        Dim yelpassoraacan As Integer
-        Dim durumk As Boolean = False
-        Dim durumc As Boolean = False
-        Dim durumm As Boolean = False
-        Dim bayrak As Boolean = False
         Dim aktarilacakkart, uzunluk As Byte
         Dim kartx, karty As Single
         en = 0
@@ -281,19 +274,14 @@ Tekrar:
     ''' from the low-card fallback.
     ''' </summary>
     Function neoynayayim()
-        Dim ii As Integer
         Dim ii2 As Byte
-        Dim ij, aktarilan As Object
         Dim ik As Byte
         Dim karty As Single
         Dim kartx As Single
-        Dim yenajan As Object
         Dim kartno As Byte
         Dim sirakarsi As Integer
-        Dim senajan As Byte
-        Dim ei, tepe, oso, rastgelekart, oyuncugandermemigerekenkart As Object
+        Dim ei, tepe, oso, rastgelekart As Object
         Dim i, i2, i3, i4 As Byte
-        aktarilan = 0
         i = 0
         i2 = 0
         i3 = 0
@@ -314,7 +302,6 @@ Tekrar:
             kartx = 356.666
             karty = 213.333
         End If
-        senajan = kozuncinsi * 13 + 1
         ' sirakarsi is the partner only when this player is elialan or eliniacan. Otherwise it stays
         ' 0 and the counts below treat every other player as outside.
         If elialan = sirakimde Then

@@ -57,7 +57,6 @@ Partial Friend Class Form1
         Dim i As Object
         Dim kacdegerli As Object
         Dim sonyazilacak As Object
-        Dim boolm As Object
         ' Seat 1 plays only on its own turn and only with cards whose nerde is 1; elialan 3 blocks
         ' this path.
         If elialan <> 3 And sirakimde = 1 Then
@@ -93,7 +92,7 @@ Partial Friend Class Form1
                 ' a trump, 4 must be a trump not below cakankozundegeri.
                 Select Case sonyazilacak
                     Case 1
-                        If (kagit(hangikart(2)).deger < oadeger Or kagit(hangikart(2)).cins <> oacins) And (oadeger <> 0) Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                        If (kagit(hangikart(2)).deger < oadeger Or kagit(hangikart(2)).cins <> oacins) And (oadeger <> 0) Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
                         If sirakimde = 1 Then
                             If kagit(hangikart(2)).nerde = 1 Then
                                 ' geciciel is set to this seat whenever its card leads or beats
@@ -112,7 +111,7 @@ Partial Friend Class Form1
                         End If
                     Case 2
                         ' cins
-                        If kagit(hangikart(2)).cins <> oacins And oadeger <> 0 Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                        If kagit(hangikart(2)).cins <> oacins And oadeger <> 0 Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
                         If sirakimde = 1 Then
                             If kagit(hangikart(2)).nerde = 1 Then
                                 kagitlar(hangikart(2)).BringToFront()
@@ -124,7 +123,7 @@ Partial Friend Class Form1
                             End If
                         End If
                     Case 3
-                        If Not kagit(hangikart(2)).koz And oadeger <> 0 Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                        If Not kagit(hangikart(2)).koz And oadeger <> 0 Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
                         If sirakimde = 1 Then
                             If kagit(hangikart(2)).nerde = 1 Then
                                 kagitlar(hangikart(2)).BringToFront()
@@ -136,7 +135,7 @@ Partial Friend Class Form1
                             End If
                         End If
                     Case 4
-                        If (Not kagit(hangikart(2)).koz Or kagit(hangikart(2)).deger < cakankozundegeri) And oadeger <> 0 Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                        If (Not kagit(hangikart(2)).koz Or kagit(hangikart(2)).deger < cakankozundegeri) And oadeger <> 0 Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
 
                         If sirakimde = 1 Then
                             If kagit(hangikart(2)).nerde = 1 Then
@@ -226,7 +225,7 @@ Partial Friend Class Form1
             End If
             Select Case sonyazilacak
                 Case 1
-                    If (kagit(hangikart(2)).deger < oadeger Or kagit(hangikart(2)).cins <> oacins) And (oadeger <> 0) Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                    If (kagit(hangikart(2)).deger < oadeger Or kagit(hangikart(2)).cins <> oacins) And (oadeger <> 0) Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
                     If sirakimde = 3 Then
                         If kagit(hangikart(2)).nerde = 3 Then
                             geciciel = 3
@@ -244,7 +243,7 @@ Partial Friend Class Form1
                     End If
                 Case 2
                     ' cins
-                    If kagit(hangikart(2)).cins <> oacins And oadeger <> 0 Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                    If kagit(hangikart(2)).cins <> oacins And oadeger <> 0 Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
                     If sirakimde = 3 Then
                         If kagit(hangikart(2)).nerde = 3 Then
                             kagitlar(hangikart(2)).BringToFront()
@@ -257,7 +256,7 @@ Partial Friend Class Form1
                         End If
                     End If
                 Case 3
-                    If Not kagit(hangikart(2)).koz And oadeger <> 0 Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                    If Not kagit(hangikart(2)).koz And oadeger <> 0 Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
                     If sirakimde = 3 Then
                         If kagit(hangikart(2)).nerde = 3 Then
                             kagitlar(hangikart(2)).BringToFront()
@@ -270,7 +269,7 @@ Partial Friend Class Form1
                         End If
                     End If
                 Case 4
-                    If (Not kagit(hangikart(2)).koz Or kagit(hangikart(2)).deger < cakankozundegeri) And oadeger <> 0 Then boolm = VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
+                    If (Not kagit(hangikart(2)).koz Or kagit(hangikart(2)).deger < cakankozundegeri) And oadeger <> 0 Then VB.MsgBox("Lütfen doğru kağıt atınız!!!", MsgBoxStyle.Critical, "BaTTaK 2011") : Exit Sub
 
                     If sirakimde = 3 Then
                         If kagit(hangikart(2)).nerde = 3 Then
