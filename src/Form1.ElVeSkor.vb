@@ -207,7 +207,7 @@ Partial Friend Class Form1
                 Val(ListBox4.Items(2)) - Val(_Label1_2.Text)
                 If elialan = 3 Then ListBox5.Items(2) = _
                 Val(ListBox5.Items(2)) - Val(_Label1_2.Text)
-                ListBox2.Items.Add("-" & CType(Val(CType(Val(_Label1_2.Text), String)), String))
+                ListBox2.Items.Add("-" & Val(_Label1_2.Text))
                 topskor1 -= Val(_Label1_2.Text)
                 ListBox3.Items.Add(CType((oyuncu(2).kacaldi + oyuncu(4).kacaldi), String))
                 topskor2 = topskor2 + oyuncu(2).kacaldi + oyuncu(4).kacaldi
@@ -229,7 +229,7 @@ Partial Friend Class Form1
                 Val(ListBox6.Items(2)) - Val(_Label2_2.Text)
                 If elialan = 4 Then ListBox7.Items(2) = _
                 Val(ListBox7.Items(2)) - Val(_Label2_2.Text)
-                ListBox3.Items.Add("-" & CType(Val(CType(Val(_Label2_2.Text), String)), String))
+                ListBox3.Items.Add("-" & Val(_Label2_2.Text))
                 topskor2 -= Val(_Label2_2.Text)
                 ListBox2.Items.Add(CType((oyuncu(1).kacaldi + oyuncu(3).kacaldi), String))
                 topskor1 = topskor1 + oyuncu(1).kacaldi + oyuncu(3).kacaldi
@@ -238,8 +238,8 @@ Partial Friend Class Form1
                 Val(ListBox6.Items(1)) + elialankacaldi
                 If elialan = 4 Then ListBox7.Items(1) = _
                 Val(ListBox7.Items(1)) + elialankacaldi
-                ListBox3.Items.Add(CType(Val(CType(elialankacaldi, String)), String))
-                topskor2 += (elialankacaldi)
+                ListBox3.Items.Add(CType(elialankacaldi, String))
+                topskor2 += elialankacaldi
                 ListBox2.Items.Add(CType((oyuncu(1).kacaldi + oyuncu(3).kacaldi), String))
                 topskor1 = topskor1 + oyuncu(1).kacaldi + oyuncu(3).kacaldi
             End If

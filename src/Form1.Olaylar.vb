@@ -69,7 +69,7 @@ Partial Friend Class Form1
                 ' if none.
                 For i = 2 To 53
                     If kagit(i).nerde = 1 And kagit(i).cins = oacins Then
-                        oyuncu(1).cakar(oacins) = 0
+                        oyuncu(1).cakar(oacins) = False
                         sonyazilacak = 2
                         kacdegerli = 1
                         If kagit(i).deger > oadeger Then sonyazilacak = 1 : kacdegerli = 1
@@ -79,11 +79,11 @@ Partial Friend Class Form1
                 ' keeps sonyazilacak at 5.
                 If elikazanan <> 1 Then
                     If kacdegerli = 0 Then
-                        oyuncu(1).cakar(oacins) = 0
+                        oyuncu(1).cakar(oacins) = False
                         For i = 2 To 53
-                            ' With no led-suit card, holding a trump sets cakar for oacins to 1
+                            ' With no led-suit card, holding a trump sets cakar for oacins to True
                             ' and sonyazilacak to 3, or 4 for a trump above cakankozundegeri.
-                            If kagit(i).koz And kagit(i).nerde = 1 Then sonyazilacak = 3 : oyuncu(1).cakar(oacins) = 1 : If kagit(i).deger > cakankozundegeri Then sonyazilacak = 4
+                            If kagit(i).koz And kagit(i).nerde = 1 Then sonyazilacak = 3 : oyuncu(1).cakar(oacins) = True : If kagit(i).deger > cakankozundegeri Then sonyazilacak = 4
                         Next i
                     End If
                 End If
@@ -103,7 +103,7 @@ Partial Friend Class Form1
                                 kagitlar(hangikart(2)).BringToFront()
                                 kagitlar(hangikart(2)).Left = kartx
                                 kagitlar(hangikart(2)).Top = karty
-                                kagit(hangikart(2)).ciktimi = 1
+                                kagit(hangikart(2)).ciktimi = True
                                 ortayaatilankagit = hangikart(2)
                                 kagit(hangikart(2)).nerde = 5
                                 herkezatti = herkezatti + 1
@@ -117,7 +117,7 @@ Partial Friend Class Form1
                                 kagitlar(hangikart(2)).BringToFront()
                                 kagitlar(hangikart(2)).Left = kartx
                                 kagitlar(hangikart(2)).Top = karty
-                                kagit(hangikart(2)).ciktimi = 1
+                                kagit(hangikart(2)).ciktimi = True
                                 kagit(hangikart(2)).nerde = 5
                                 herkezatti = herkezatti + 1
                             End If
@@ -129,7 +129,7 @@ Partial Friend Class Form1
                                 kagitlar(hangikart(2)).BringToFront()
                                 kagitlar(hangikart(2)).Left = kartx
                                 kagitlar(hangikart(2)).Top = karty
-                                kagit(hangikart(2)).ciktimi = 1
+                                kagit(hangikart(2)).ciktimi = True
                                 kagit(hangikart(2)).nerde = 5
                                 herkezatti = herkezatti + 1
                             End If
@@ -144,7 +144,7 @@ Partial Friend Class Form1
                                 kagitlar(hangikart(2)).BringToFront()
                                 kagitlar(hangikart(2)).Left = kartx
                                 kagitlar(hangikart(2)).Top = karty
-                                kagit(hangikart(2)).ciktimi = 1
+                                kagit(hangikart(2)).ciktimi = True
                                 kagit(hangikart(2)).nerde = 5
                                 herkezatti = herkezatti + 1
                                 ' After an overtrump oadeger becomes 15, so a later led-suit card
@@ -166,16 +166,16 @@ Partial Friend Class Form1
                             kagitlar(hangikart(2)).BringToFront()
                             kagitlar(hangikart(2)).Left = kartx
                             kagitlar(hangikart(2)).Top = karty
-                            kagit(hangikart(2)).ciktimi = 1
+                            kagit(hangikart(2)).ciktimi = True
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
                         End If
 
                         For i = 1 To 4
-                            kagitlaroyun(i).Visible = 0
+                            kagitlaroyun(i).Visible = False
                         Next i
                         ' Only the marker for oacins, 1 to 4, stays visible.
-                        kagitlaroyun(oacins).Visible = 1
+                        kagitlaroyun(oacins).Visible = True
                 End Select
                 Call kartsirala()
                 ' Pause for the speed set on Slider1 before the next seat acts.
@@ -234,7 +234,7 @@ Partial Friend Class Form1
                             kagitlar(hangikart(2)).BringToFront()
                             kagitlar(hangikart(2)).Top = karty
                             kagitlar(hangikart(2)).Left = kartx
-                            kagit(hangikart(2)).ciktimi = 1
+                            kagit(hangikart(2)).ciktimi = True
                             ortayaatilankagit = hangikart(2)
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
@@ -249,7 +249,7 @@ Partial Friend Class Form1
                             kagitlar(hangikart(2)).BringToFront()
                             kagitlar(hangikart(2)).Top = karty
                             kagitlar(hangikart(2)).Left = kartx
-                            kagit(hangikart(2)).ciktimi = 1
+                            kagit(hangikart(2)).ciktimi = True
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
                             sonrakiyaz = 5
@@ -262,7 +262,7 @@ Partial Friend Class Form1
                             kagitlar(hangikart(2)).BringToFront()
                             kagitlar(hangikart(2)).Top = karty
                             kagitlar(hangikart(2)).Left = kartx
-                            kagit(hangikart(2)).ciktimi = 1
+                            kagit(hangikart(2)).ciktimi = True
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
                             sonrakiyaz = 5
@@ -278,7 +278,7 @@ Partial Friend Class Form1
                             kagitlar(hangikart(2)).BringToFront()
                             kagitlar(hangikart(2)).Top = karty
                             kagitlar(hangikart(2)).Left = kartx
-                            kagit(hangikart(2)).ciktimi = 1
+                            kagit(hangikart(2)).ciktimi = True
                             kagit(hangikart(2)).nerde = 5
                             herkezatti = herkezatti + 1
                             oadeger = 15
@@ -296,15 +296,15 @@ Partial Friend Class Form1
                         kagitlar(hangikart(2)).BringToFront()
                         kagitlar(hangikart(2)).Top = karty
                         kagitlar(hangikart(2)).Left = kartx
-                        kagit(hangikart(2)).ciktimi = 1
+                        kagit(hangikart(2)).ciktimi = True
                         kagit(hangikart(2)).nerde = 5
                         herkezatti = herkezatti + 1
                         sonrakiyaz = 5
                     End If
                     For i = 1 To 4
-                        kagitlaroyun(i).Visible = 0
+                        kagitlaroyun(i).Visible = False
                     Next i
-                    kagitlaroyun(oacins).Visible = 1
+                    kagitlaroyun(oacins).Visible = True
             End Select
             Call kartsirala()
             Call Delay(Slider1.Value)
