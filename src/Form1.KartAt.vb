@@ -78,7 +78,7 @@ Partial Friend Class Form1
 		' When herkezatti is 3, all the heuristics are skipped. sonkartlar then takes the trick
 		' with the cheapest winning card, or else throws the lowest.
 		If herkezatti <> 3 Then
-			'önce karþýya atýlan hayat kartlarý görmek için önce as sonra papan
+			'önce karşıya atılan hayat kartları görmek için önce as sonra papan
 			If kagit(say.as).nerde = sirakimde And kagit(say.papaz).nerde = sirakarsi And herkezatti = 1 Then
 				For i = ortayaatilankagit To say.as
 					If kagit(i).nerde = sirakimde Then
@@ -98,7 +98,7 @@ Partial Friend Class Form1
 					End If
 				Next
 			End If
-			'eðer rakibin elinde hayat yoksa
+			'eğer rakibin elinde hayat yoksa
 			If kagit(say.as).nerde = sirakimde And kagit(say.kiz).nerde <> sirakimde And oadeger < 6 And kagit(say.as).deger = 14 And sirakarsi = 0 And herkezatti = 1 Then
 				Dim rastgele As Single
 				Randomize()
@@ -116,16 +116,16 @@ Partial Friend Class Form1
 						sivribu += 1
 					End If
 					If kagit(i).nerde = sirakimde Then
-						'sirada olanýn boy attýðý kartlarý tespit ediyor
+						'sirada olanın boy attığı kartları tespit ediyor
 						sirakacmasi += 1
 					End If
 					If kagit(i).nerde = eliniacan And elacanoynadi Then
-						'elde kalan kartlarý görmek için eliniacandaki kartlarýna bakýyor
+						'elde kalan kartları görmek için eliniacandaki kartlarına bakıyor
 						elacandaki += 1
 					End If
 					If kagit(i).nerde = eliniacan And Not elacanoynadi And kagit(i).deger < 10 Then
-						'sirada olmayanýn elindeki sirada olan kartlaya sýrasýna göre  atýyor bylm.
-						'neredeki yukardaki stamenta bir kart bulup onu saklýyor 
+						'sirada olmayanın elindeki sirada olan kartlaya sırasına göre  atıyor bylm.
+						'neredeki yukardaki stamenta bir kart bulup onu saklıyor 
 						neredeki = i
 						sirakacmayok += 1
 					End If
@@ -137,10 +137,10 @@ Partial Friend Class Form1
 					rastgele = 4
 				End If
 				' A value of 0 never passes any threshold, so this lead is blocked.
-				If sirakacmayok = 1 Then    'sirada olmayanýn sirada olan kartý 1 se sýrasýna göre karþýya atýr
+				If sirakacmayok = 1 Then    'sirada olmayanın sirada olan kartı 1 se sırasına göre karşıya atır
 					rastgele = 0
 				End If
-				If sirakacmasi = 3 Then	'sirada kaç tane kart varsa ortaya atacaðý deger adna göre artar
+				If sirakacmasi = 3 Then	'sirada kaç tane kart varsa ortaya atacağı deger adna göre artar
 					acmasiyuksek = 4.5
 				End If
 				If sirakacmasi = 4 Then
@@ -174,7 +174,7 @@ Partial Friend Class Form1
 			End If
 
 			Dim ortayadushmankarti As Byte = 0
-			'sýradaki oyuncu diðeri tarafýndan tutulmuþ kartlardann ortaya atýyor
+			'sıradaki oyuncu diğeri tarafından tutulmuş kartlardann ortaya atıyor
 			If eliniacan = sirakimde + 1 Or (sirakimde = 4 And eliniacan = 1) Then
 				For i = say.ikili To say.as
 					If kagit(i).nerde = eliniacan Then
@@ -191,14 +191,14 @@ Partial Friend Class Form1
 
 				' eliniacan holds none of this suit but has a trump, so beating now is pointless.
 				If ortayadushmankarti = 0 Then
-					'ra hiçSK karþý karta karþý cikmayacak koscek için
+					'ra hiçSK karşı karta karşı cikmayacak koscek için
 					For i = 2 To 53
 						If kagit(i).nerde = eliniacan And kagit(i).koz Then
 							GoTo sonkartlar
 						End If
 					Next
 				End If
-				If ortayadushmankarti = 0 Then ortayadushmankarti = 1 'ilk önce üstünlðü göremek için1 deðerini verdik
+				If ortayadushmankarti = 0 Then ortayadushmankarti = 1 'ilk önce üstünlğü göremek için1 değerini verdik
 				For i = ortayaatilankagit To say.as
 					' A value of 1 means any held card is thrown, the first from ortayaatilankagit
 					' upward.
@@ -224,7 +224,7 @@ Partial Friend Class Form1
 			End If
 			Dim kartpassmi As Byte = 0
 			Dim bunupass As Byte = 0
-			'sikintiya düþtü bu yüzden ortasya atýyor
+			'sikintiya düştü bu yüzden ortasya atıyor
 			If eliniacan = sirakimde - 1 Or (sirakimde = 1 And eliniacan = 4) Then
 				For i = say.ikili To say.as
 					If kagit(i).nerde = eliniacan And kagit(i).deger > oadeger Then
@@ -232,7 +232,7 @@ Partial Friend Class Form1
 					End If
 					Application.DoEvents()
 				Next
-				'eliniacanýn dusmani kartý varsa onu ortaya atar ve off.et odeðerini eliniza gore ver
+				'eliniacanın dusmani kartı varsa onu ortaya atar ve off.et odeğerini eliniza gore ver
 				For i = ortayaatilankagit To say.as
 					' This keeps the last unplayed card above ortayaatilankagit that neither this
 					' seat nor eliniacan holds.
@@ -241,10 +241,10 @@ Partial Friend Class Form1
 					End If
 					Application.DoEvents()
 				Next
-				'passlediði kart indisini bulamýþ olduðu iin dusmanlarýn ben yukarýdaki passlyorumdan kurtulamadým
-				'sýrada olmayanýn passlediði dusmanýn elindeki kart la ayný anda passldýðý
-				'kartlarý elinda varmý diye ksmaya gidildi iken elindeki kartlardan ilkini ortaya atarsa
-				'hiçbirþey olmadý bunun sonuca baðlayalým diye burayý yaptýk
+				'passlediği kart indisini bulamış olduğu iin dusmanların ben yukarıdaki passlyorumdan kurtulamadım
+				'sırada olmayanın passlediği dusmanın elindeki kart la aynı anda passldığı
+				'kartları elinda varmı diye ksmaya gidildi iken elindeki kartlardan ilkini ortaya atarsa
+				'hiçbirşey olmadı bunun sonuca bağlayalım diye burayı yaptık
 				If kartpassmi <> 0 Then
 					For i = kartpassmi To say.as
 						If kagit(i).nerde = sirakimde And kagit(i).deger > oadeger Then
@@ -284,7 +284,7 @@ Partial Friend Class Form1
 					Next
 				End If
 			End If
-			'sirada olanýn Elinde bacaklý vur yoo krzkes vur 12 ve Asý varsa vurur
+			'sirada olanın Elinde bacaklı vur yoo krzkes vur 12 ve Ası varsa vurur
 			If oadeger < 12 And kagit(say.as).nerde = sirakimde And kagit(say.as).deger = 14 And kagit(say.papaz).nerde <> sirakarsi And kagit(say.kiz).nerde = sirakimde And (kagit(say.papaz).nerde <> eliniacan Or elacanoynadi) Then
 				Dim rastgele As Single
 				Randomize()
@@ -464,7 +464,7 @@ sonkartlar:
 	''' this does not call kartsirala or Delay.
 	''' </summary>
 	Sub kozcek(ByVal karsi As Byte, ByVal kalankoz As Byte)
-		'sýra onda ise kozu cekiyo
+		'sıra onda ise kozu cekiyo
 		Dim i As Integer = 0
 		Dim k As Object
 		Dim kartx As Single
@@ -503,8 +503,8 @@ sonkartlar:
 		' Lead from the top four trumps when this seat holds the highest two, or they are gone, or
 		' few trumps remain.
 		If (kagit(bulunankoz).nerde = sirakimde Or kagit(bulunankoz).ciktimi) And (kagit(bulunankoz - 1).nerde = sirakimde Or kagit(bulunankoz - 1).ciktimi Or kalankoz <= rastgele) Then
-			'eðer en bükük kart sirada geliyorsa cekmeye cok gerek olmadan cekiyor aaa geliyor ya
-			'eðer en bukugun onceki kartý da sirada gelirse buda cekmesi gereksz býrkmasý iin
+			'eğer en bükük kart sirada geliyorsa cekmeye cok gerek olmadan cekiyor aaa geliyor ya
+			'eğer en bukugun onceki kartı da sirada gelirse buda cekmesi gereksz bırkması iin
 			For k = bulunankoz To bulunankoz - 3 Step -1
 				If kagit(k).nerde = sirakimde Then
 					ortayaatilankagit = k
@@ -523,7 +523,7 @@ sonkartlar:
 				End If
 			Next
 		End If
-		'eðer onceki kart dusmanysa cekmeye cok gerek yok çekiyor ne olmus yani na olucaksa oturdun
+		'eğer onceki kart dusmanysa cekmeye cok gerek yok çekiyor ne olmus yani na olucaksa oturdun
 		If kagit(bulunankoz).nerde = karsi Or (kagit(bulunankoz).nerde = sirakimde And kagit(bulunankoz - 1).nerde = karsi) Then
 			' The upper bound stops at the 2 of trump. For example, bulunankoz = 26 with deger 13
 			' gives 26 - 13 + 2 = 15.
@@ -549,8 +549,8 @@ sonkartlar:
 		' card held by someone else.
 		i = bulunankoz - 1
 		If kalankoz < 5 And kacoldu < 3 And Not kagit(bulunankoz).nerde = sirakimde Then
-			'Hemen yanýndaki kart senin dusmanýndý onu bulduk
-			'eðer dusmansa sýradaki kartý onun deðeri kadar artýr ve kartayaatýp ayný anda ben des çekiyorum 
+			'Hemen yanındaki kart senin dusmanındı onu bulduk
+			'eğer dusmansa sıradaki kartı onun değeri kadar artır ve kartayaatıp aynı anda ben des çekiyorum 
 			For k = bulunankoz - 1 To bulunankoz - kagit(bulunankoz).deger + 2 Step -1
 				If kagit(k).nerde = karsi Then
 					i = k
