@@ -11,24 +11,12 @@ Partial Class Form1
     'değişken kısmı
     'oyuncu
     Public oyuncu(4) As el
-    ''' <summary>
-    ''' VB array bounds are inclusive, so (53) gives 54 slots, indexed 0 to 53. Every array here
-    ''' follows this rule; for example, oyuncu(4) has five slots, 0 to 4.
-    ''' </summary>
     Public kagit(53) As kart
     'denenecek oyuncuresimleri
     Public oyuncuresimleri(4) As String
     'kartların kapalı halleri için
     Public kagitlar(53) As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' This array has the same bound as kagitlar and kagit, so an index that is valid in one of
-    ''' them is valid in all three.
-    ''' </summary>
     Public kagitlaryan(53) As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' This gives 15 slots (0 to 14), while kagitlarkapaliyan below has 27 (0 to 26). Loops over
-    ''' them need different limits.
-    ''' </summary>
     Public kagitlarkapalidik(14) As System.Windows.Forms.PictureBox
     Public kagitlarkapaliyan(26) As System.Windows.Forms.PictureBox
     Public kagitlarkoz(4) As System.Windows.Forms.PictureBox
@@ -38,9 +26,6 @@ Partial Class Form1
     'bütün oyuncuresimleri burada beklenecek
     Public tumoyuncuresimler(29) As System.Windows.Forms.PictureBox
 
-    ''' <summary>
-    ''' This attribute makes the debugger step over the constructor.
-    ''' </summary>
     <DebuggerNonUserCode()>
     Public Sub New()
         InitializeComponent()
@@ -48,22 +33,14 @@ Partial Class Form1
 
     <DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
-        ' Components are released only on an explicit Dispose call. On the finalizer path
-        ' (Disposing False), other managed objects may already be finalized, so they are left
-        ' alone.
         If Disposing Then
             If components IsNot Nothing Then
                 components.Dispose()
             End If
         End If
-        ' This runs on both paths, so the base Form always does its own cleanup.
         MyBase.Dispose(Disposing)
     End Sub
 
-    ''' <summary>
-    ''' WithEvents lets handlers attach through Handles clauses. Assigning a new control to one of
-    ''' these fields moves those handlers to the new control.
-    ''' </summary>
     Public WithEvents moyeni As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents mocizgi As System.Windows.Forms.ToolStripSeparator
     Public WithEvents mocikis As System.Windows.Forms.ToolStripMenuItem

@@ -6,13 +6,6 @@ Partial Class Form1
 #Region " Windows Form Designer generated code "
 
 
-    ''' <summary>
-    ''' WithEvents lets handlers bind through Handles clauses that name these fields. Assigning a
-    ''' new PictureBox to one of them detaches its handlers from the old control and attaches them
-    ''' to the new one. Each card image is a separate field, not an array element, so code acting on
-    ''' every card must name or enumerate each field. Renaming a field breaks any Handles clause or
-    ''' outside reference that uses its name.
-    ''' </summary>
     Public WithEvents _Image1_51 As System.Windows.Forms.PictureBox
     Public WithEvents _Image1_50 As System.Windows.Forms.PictureBox
     Public WithEvents _Image1_49 As System.Windows.Forms.PictureBox
@@ -62,10 +55,6 @@ Partial Class Form1
     Public WithEvents _Image1_4 As System.Windows.Forms.PictureBox
     Public WithEvents _Image1_3 As System.Windows.Forms.PictureBox
     Public WithEvents _Image1_2 As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' Being Public, this label can be read and written from outside the form. It follows the same
-    ''' WithEvents and renaming rules as the card images.
-    ''' </summary>
     Public WithEvents _Label3_0 As System.Windows.Forms.Label
 #End Region
 
