@@ -150,7 +150,7 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reklamresmi.Click
+    Private Sub reklamresmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reklamresmi.Click
         Dim myProcess As New Process
         ' The URL opens through the shell, so whichever browser handles the link scheme opens it.
         With myProcess.StartInfo
